@@ -76,4 +76,6 @@ Partial Class D35892
     Public WithEvents optBuck1Forced As System.Windows.Forms.RadioButton
     Public WithEvents optBuck1Burst As System.Windows.Forms.RadioButton
 
+    Private Sub InitializeComponentPart3() 'PLACEHOLDER
+    End Sub
 End Class

@@ -93,13 +93,13 @@ Public Class FTDIinterface
         RxBytes = 0
         FTDIbusy = True
 
-        EndTime = Timer() + 1
+        EndTime = DateAndTime.Timer() + 1
 
         strReadBuffer = ""
 
         ' Waits up to about one second for at least BytesRequested bytes to queue. RxBytes starts
         ' at 0, so a request of 0 skips the wait.
-        Do While (Timer() <= EndTime) And (BytesRequested <> 0) And (BytesRequested > RxBytes)
+        Do While (DateAndTime.Timer() <= EndTime) And (BytesRequested <> 0) And (BytesRequested > RxBytes)
 
             ReturnCode = FT_GetQueueStatus(DeviceHandle, RxBytes)
 
@@ -107,7 +107,7 @@ Public Class FTDIinterface
 
         ' The loop ends early only once enough bytes are queued. A timeout or a failed queue query
         ' reports failure without reading anything.
-        If Timer() > EndTime Or ReturnCode <> 0 Then
+        If DateAndTime.Timer() > EndTime Or ReturnCode <> 0 Then
             FTDIbusy = False
             FTDIreceive = "Read failed"
             Exit Function

@@ -91,4 +91,6 @@ Partial Class ResistorValuesform
     Public WithEvents RupLDO2tol As System.Windows.Forms.TextBox
     Public WithEvents RupLDO2vallabel As System.Windows.Forms.Label
     Public WithEvents B1RloTolLabel As System.Windows.Forms.Label
+    Private Sub InitializeComponent() 'PLACEHOLDER
+    End Sub
 End Class

@@ -1,0 +1,4 @@
+Partial Friend Class Sequencingform
+    Private Sub InitializeComponent() 'PLACEHOLDER
+    End Sub
+End Class
