@@ -7,11 +7,11 @@ Partial Class D35892
 	''' </summary>
 	Private Sub updateknobs()
 		
-		' SCR1 bit 6 drives the continuous option directly.
+		' SCR1 bit 6 set is burst, clear is continuous, as optBBBurst_Click and optBBContinuous_Click write it.
 		If (Convert.ToByte(SCR1writeBox.Text, 16) And CByte(&H40)) Then
-			optBBContinuous.Checked = True
+			optBBBurst.Checked = True
 		Else
-			optBBContinuous.Checked = False
+			optBBContinuous.Checked = True
 		End If
 		
 		' Each buck has a two-bit mode field in SCR1: 00 gives skip, high bit set gives forced (10

@@ -409,12 +409,13 @@ Partial Friend Class Sequencingform
                 ' here; every input and delay combo needs a selection.
                 tempInString = B1InputComboBox.SelectedIndex
                 tempDelay = B1DelayComboBox.SelectedIndex
-                ' Inputs 0 and 7 take half the threshold code; index 7 takes this branch, so it is
-                ' never shifted by the test below.
+                ' Inputs 0 (VIN) and 7 (Buck-Boost) are read through the divider and take half the
+                ' threshold code; index 7 is sent as Buck-Boost's input code 8.
                 If B1InputComboBox.SelectedIndex = 0 Or B1InputComboBox.SelectedIndex = 7 Then
                     ' temp / 2 is a Double and Math.Round rounds halves to even, e.g. 75 gives
                     ' 37.5, which rounds to 38, while 125 gives 62.5, which rounds to 62.
                     temp = Math.Round(temp / 2)
+                    If B1InputComboBox.SelectedIndex = 7 Then tempInString = 8
                 ElseIf B1InputComboBox.SelectedIndex = 1 Then
                     ' The WAKE choice is sent as input code 9, not as its list index.
                     tempInString = 9
@@ -445,6 +446,7 @@ Partial Friend Class Sequencingform
                 tempDelay = B2DelayComboBox.SelectedIndex
                 If B2InputComboBox.SelectedIndex = 0 Or B2InputComboBox.SelectedIndex = 7 Then
                     temp = Math.Round(temp / 2)
+                    If B2InputComboBox.SelectedIndex = 7 Then tempInString = 8
                 ElseIf B2InputComboBox.SelectedIndex = 1 Then
                     tempInString = 9
                 ElseIf B2InputComboBox.SelectedIndex > 5 Then
@@ -473,6 +475,7 @@ Partial Friend Class Sequencingform
                 tempDelay = B3DelayComboBox.SelectedIndex
                 If B3InputComboBox.SelectedIndex = 0 Or B3InputComboBox.SelectedIndex = 7 Then
                     temp = Math.Round(temp / 2)
+                    If B3InputComboBox.SelectedIndex = 7 Then tempInString = 8
                 ElseIf B3InputComboBox.SelectedIndex = 1 Then
                     tempInString = 9
                 ElseIf B3InputComboBox.SelectedIndex > 6 Then
@@ -529,6 +532,7 @@ Partial Friend Class Sequencingform
                 tempDelay = LDO2DelayComboBox.SelectedIndex
                 If LDO2InputComboBox.SelectedIndex = 0 Or LDO2InputComboBox.SelectedIndex = 7 Then
                     temp = Math.Round(temp / 2)
+                    If LDO2InputComboBox.SelectedIndex = 7 Then tempInString = 8
                 ElseIf LDO2InputComboBox.SelectedIndex = 1 Then
                     tempInString = 9
                 ElseIf LDO2InputComboBox.SelectedIndex > 1 Then
@@ -557,6 +561,7 @@ Partial Friend Class Sequencingform
                 tempDelay = LDO3DelayComboBox.SelectedIndex
                 If LDO3InputComboBox.SelectedIndex = 0 Or LDO3InputComboBox.SelectedIndex = 7 Then
                     temp = Math.Round(temp / 2)
+                    If LDO3InputComboBox.SelectedIndex = 7 Then tempInString = 8
                 ElseIf LDO3InputComboBox.SelectedIndex = 1 Then
                     tempInString = 9
                 ElseIf LDO3InputComboBox.SelectedIndex > 2 Then
@@ -585,6 +590,7 @@ Partial Friend Class Sequencingform
                 tempDelay = LDO4DelayComboBox.SelectedIndex
                 If LDO4InputComboBox.SelectedIndex = 0 Or LDO4InputComboBox.SelectedIndex = 7 Then
                     temp = Math.Round(temp / 2)
+                    If LDO4InputComboBox.SelectedIndex = 7 Then tempInString = 8
                 ElseIf LDO4InputComboBox.SelectedIndex = 1 Then
                     tempInString = 9
                 ElseIf LDO4InputComboBox.SelectedIndex > 3 Then
@@ -616,6 +622,7 @@ Partial Friend Class Sequencingform
                 tempDelay = PWRONDelayComboBox.SelectedIndex
                 If PWRONInputComboBox.SelectedIndex = 0 Or PWRONInputComboBox.SelectedIndex = 7 Then
                     temp = Math.Round(temp / 2)
+                    If PWRONInputComboBox.SelectedIndex = 7 Then tempInString = 8
                 ElseIf PWRONInputComboBox.SelectedIndex > 0 Then
                     tempInString = tempInString + 1
                 End If
