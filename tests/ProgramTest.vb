@@ -9,18 +9,28 @@ Public MustInherit Class ProgramTest
     Protected Main As D35892
     Protected Messages As New List(Of String)
     Private ReadOnly Steps As New Queue(Of KeyValuePair(Of String, Action(Of Form)))
+    Private Deadline As Date
+    Private Failure As Exception
 
     <SetUp> Public Sub StartProgram()
         Dim work As String = IO.Path.Combine(IO.Path.GetTempPath(), "dc1808bb-tests")
         IO.Directory.CreateDirectory(work)
         Environment.CurrentDirectory = work
         IO.File.Delete(DataFile)
+        AddHandler Application.ThreadException, AddressOf Failed
         Start()
     End Sub
 
     <TearDown> Public Sub CloseProgram()
         If Not Main.IsDisposed Then Main.Close()
         My.MyProject.Forms.D35892 = Nothing
+        RemoveHandler Application.ThreadException, AddressOf Failed
+        If Failure IsNot Nothing Then Throw New Exception("the program failed", Failure)
+    End Sub
+
+    ''' <summary>An exception in one of the program's event handlers fails the test instead of showing a dialog.</summary>
+    Private Sub Failed(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+        Failure = e.Exception
     End Sub
 
     Protected Sub Start()
@@ -80,26 +90,37 @@ Public MustInherit Class ProgramTest
 
     ''' <summary>Does what the user does and runs the queued steps in the modal loops it opens.</summary>
     Protected Sub Run(ByVal userAction As Action)
+        Deadline = Date.Now.AddSeconds(20)
         Watch()
         userAction()
-        Dim until As Date = Date.Now.AddSeconds(5)
-        Do While Steps.Count > 0 AndAlso Date.Now < until
+        Do While Steps.Count > 0 AndAlso Date.Now < Deadline
             Application.DoEvents()
         Loop
+        If Failure IsNot Nothing Then Throw New Exception("a step failed", Failure)
         Assert.That(Steps, [Is].Empty, "steps that found no form")
     End Sub
 
-    ''' <summary>Each step runs from a timer of its own, so the steps after it run in the modal loops it opens.</summary>
+    ''' <summary>
+    ''' Each step runs from a timer of its own, so the steps after it run in the modal loops it
+    ''' opens. Past the deadline the open dialogs are closed, so a failing test ends.
+    ''' </summary>
     Private Sub Watch()
         Dim timer As New Timer() With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    If Steps.Count = 0 Then timer.Dispose() : Return
                                    For Each f As Form In New ArrayList(Application.OpenForms)
-                                       If f.Visible AndAlso f.GetType().Name = Steps.Peek().Key Then
+                                       If Date.Now > Deadline AndAlso f IsNot Main Then
+                                           f.Close()
+                                       ElseIf f.Visible AndAlso f.GetType().Name = Steps.Peek().Key Then
                                            timer.Dispose()
                                            Dim action As Action(Of Form) = Steps.Dequeue().Value
                                            Watch()
-                                           action(f)
+                                           Try
+                                               action(f)
+                                           Catch e As Exception
+                                               Failure = e
+                                               Deadline = Date.Now
+                                           End Try
                                            Return
                                        End If
                                    Next
