@@ -56,9 +56,8 @@ Public Class AdvancedSettingsForm
 
     
     ''' <summary>
-    ''' Loads every control from the current box text. Shown is raised only the first time a form is
-    ''' displayed, so if this instance is hidden and shown again, the controls keep their last
-    ''' state.
+    ''' Loads every control from the current box text. The dialog is closed after each use, so Shown
+    ''' is raised again at every opening.
     ''' </summary>
     Private Sub AdvancedSettingsForm_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         'Set GUI to show current settings
@@ -195,8 +194,9 @@ Public Class AdvancedSettingsForm
 
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        ' Hides rather than closes, so the instance and its control state stay alive.
-        Me.Hide()
+        ' Closing a dialog shown with ShowDialog hides it, so the instance and its control state
+        ' stay alive; under Mono only a close enables the main window again.
+        Me.Close()
     End Sub
 
 

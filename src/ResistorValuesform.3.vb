@@ -5,8 +5,8 @@ Partial Public Class ResistorValuesform
 
     ''' <summary>
     ''' Puts the last applied values back into every tab, not just the visible one, so edits made
-    ''' since the last Apply are discarded. Hiding rather than closing keeps this instance and its
-    ''' stored fields alive for the next show.
+    ''' since the last Apply are discarded. Closing a dialog shown with ShowDialog hides it, so this
+    ''' instance and its stored fields stay alive for the next show.
     ''' </summary>
     Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
         RupB1val.Text = RupB1
@@ -35,14 +35,14 @@ Partial Public Class ResistorValuesform
         RloLDO1tol.Text = RloLDO1trnc
         RupLDO2tol.Text = RupLDO2trnc
         RloLDO2tol.Text = RloLDO2trnc
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
-        ' Apply must run before Hide so the stored fields hold the edited values once the dialog
+        ' Apply must run before Close so the stored fields hold the edited values once the dialog
         ' is gone.
         cmdApply_Click(cmdApply, New System.EventArgs())
-        Me.Hide()
+        Me.Close()
     End Sub
 
     ''' <summary>

@@ -15,8 +15,8 @@ Partial Class Sequencingform
     Public WithEvents DownloadTableButton As System.Windows.Forms.Button
 
     ''' <summary>
-    ''' Shown is raised only the first time the form is displayed, so these copies and button states
-    ''' are not refreshed if the form is hidden and shown again.
+    ''' The dialog is closed after each use, so Shown refreshes these copies and button states at
+    ''' every opening.
     ''' </summary>
     Private Sub Sequencingform_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         D35892.CheckLDO4OnOff.Checked = False       'unchecks LDO4 control on main form

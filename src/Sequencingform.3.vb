@@ -348,11 +348,12 @@ Partial Friend Class Sequencingform
         End If
     End Sub
 
-    'Hides form
+    'Closes (hides) the dialog
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        ' Hide rather than Close keeps CurrentlyOn and the button states for the next time the
-        ' form is shown.
-        Me.Hide()
+        ' Closing a dialog shown with ShowDialog hides it and keeps CurrentlyOn and the button
+        ' states for the next time the form is shown; under Mono only a close enables the main
+        ' window again.
+        Me.Close()
     End Sub
 
 

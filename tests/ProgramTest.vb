@@ -17,6 +17,9 @@ Public MustInherit Class ProgramTest
         IO.Directory.CreateDirectory(work)
         Environment.CurrentDirectory = work
         IO.File.Delete(DataFile)
+        Messages.Clear()
+        Steps.Clear()
+        Failure = Nothing
         AddHandler Application.ThreadException, AddressOf Failed
         Start()
     End Sub
