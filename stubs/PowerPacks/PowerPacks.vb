@@ -1,9 +1,6 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks, which no registry here serves: only the members
 ' that the forms' designer code calls. A ShapeContainer is a control that paints its line and
 ' oval shapes with their border colour and width.
-Imports System.Drawing
-Imports System.Windows.Forms
-
 Namespace Microsoft.VisualBasic.PowerPacks
 
     Public MustInherit Class Shape
