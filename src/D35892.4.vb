@@ -53,10 +53,13 @@ Partial Public Class D35892
             Dim Reader As New OBDEREN35892PersistentData()
             Dim FileStream As System.IO.Stream = New System.IO.FileStream("OBDEREN35892Data.dat", System.IO.FileMode.Open)
             Dim BinaryFormatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-            Reader = DirectCast(BinaryFormatter.Deserialize(FileStream), OBDEREN35892PersistentData)
+            Try
+                Reader = DirectCast(BinaryFormatter.Deserialize(FileStream), OBDEREN35892PersistentData)
+            Finally
+                FileStream.Close()
+            End Try
             'Setup a startup switch
             OptStartupLoadStored.Checked = Reader.SaveConfig
-            FileStream.Close()
             If OptStartupLoadStored.Checked Then
                 commandLoadStored_Click(commandLoadStored, New System.EventArgs())
             Else
@@ -118,8 +121,11 @@ Partial Public Class D35892
             Dim Reader As New OBDEREN35892PersistentData()
             Dim FileStream As System.IO.Stream = New System.IO.FileStream("OBDEREN35892Data.dat", System.IO.FileMode.Open)
             Dim BinaryFormatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-            Reader = DirectCast(BinaryFormatter.Deserialize(FileStream), OBDEREN35892PersistentData)
-            FileStream.Close()
+            Try
+                Reader = DirectCast(BinaryFormatter.Deserialize(FileStream), OBDEREN35892PersistentData)
+            Finally
+                FileStream.Close()
+            End Try
             'RestorePersistentData
             SCR1writeBox.Text = Reader.SCR1regval
             OVENwriteBox.Text = Reader.OVENregval

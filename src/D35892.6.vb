@@ -608,7 +608,7 @@ Partial Class D35892
 		' With auto-update off, TextChanged sends nothing, so this method sends its own command
 		' string.
 		If checkAutoUpdateCommand.Checked = False Then
-			DC590B.FTDIsend(String.Concat("sS6ES0FS", mystring, "pZ"))
+			DC590B.FTDIsend(String.Concat("sS68S10S", mystring, "pZ"))
 			TestFTDIStatus(1)
 		End If
 	End Sub

@@ -67,7 +67,8 @@ Public Class FTDIinterface
 
         ReturnCode = FT_SetTimeouts(DeviceHandle, Read_Timeout, Write_Timeout)
         If ReturnCode <> FT_OK Then
-            FTDIopenbyname = "Open Failed"
+            FT_Close(DeviceHandle)
+            FTDIopenbyname = "Open failed"
             Exit Function
         End If
 
@@ -119,6 +120,10 @@ Public Class FTDIinterface
         ReturnCode = FT_Read(DeviceHandle, strReadBuffer, RxBytes, BytesRead)
 
         FTDIbusy = False
+        If ReturnCode <> FT_OK Then
+            FTDIreceive = "Read failed"
+            Exit Function
+        End If
         FTDIreceive = "Read success"
 
     End Function

@@ -192,9 +192,9 @@ Partial Friend Class Sequencingform
 
                 ' Same two-digit padding as in the single regulator handlers, e.g. 5 gives "05".
                 If CurrentlyOn < 16 Then
-                    sendstring = "0" & Convert.ToString(CurrentlyOn, 16) ' sets the variable for sending later
+                    sendstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper ' sets the variable for sending later
                 Else
-                    sendstring = Convert.ToString(CurrentlyOn, 16)
+                    sendstring = Convert.ToString(CurrentlyOn, 16).ToUpper
                 End If
                 D35892.DC590B.FTDIsend("sS6ES0FS" & sendstring & "pZ")
                 D35892.TestFTDIStatus(1)

@@ -159,6 +159,10 @@ Public Class MainWindowTests
         Click(Main.CheckLDO4OnOff)
         Readback()
         Assert.That(Main.LDO4ActualBox.Text, [Is].EqualTo("0"))
+        Click(Main.checkAutoUpdateCommand)
+        Click(Main.CheckLDO4OnOff)
+        Readback()
+        Assert.That({Main.OVENreadBox.Text, Main.LDO4ActualBox.Text}, [Is].EqualTo({"40", "1.81"}))
     End Sub
 
     <Test> Public Sub ProductPageButtonHandsTheAddressToTheOpener()
