@@ -1,7 +1,7 @@
 Partial Friend Class Sequencingform
     Inherits System.Windows.Forms.Form
 
-#Region " PMBus Device Settings Tab "
+#Region " Threshold Text Boxes "
     ''' <summary>
     ''' Every "#" in Text becomes "0" wherever it sits, so "1.#5" is left as "1.05". The fill runs
     ''' when focus leaves, so Text read while the field still has focus can still hold "#".
