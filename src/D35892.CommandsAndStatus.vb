@@ -9,9 +9,8 @@ Partial Public Class D35892
     Private Sub D3589_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Timer1.Enabled = False
         'initialize for DC590B operations:
-        Dim dummy2 As Integer
         If DC590B.FTDIopenbyname("USB SERIAL CONTROLLER") = "Open failed" Then
-            dummy2 = MessageBox.Show("OBDEREN3589-2 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("OBDEREN3589-2 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End
         End If
         'allow control events for settings and status
@@ -40,12 +39,12 @@ Partial Public Class D35892
         'set D6 in DIRB
         DC590B.FTDIsend("sSC1QRp")
         DC590B.FTDIreceive(4)
-        Dim VRRCRregval As Byte = Convert.ToByte(DC590B.strReadBuffer.Substring(2, 2), 16)
-        VRRCRregval = VRRCRregval Or &H40
-        If VRRCRregval < &H10 Then
-            DC590B.FTDIsend("sSC0S" & DC590B.strReadBuffer.Substring(0, 2) & "S0" & Convert.ToString(VRRCRregval, 16) & "p")
+        Dim DIRBregval As Byte = Convert.ToByte(DC590B.strReadBuffer.Substring(2, 2), 16)
+        DIRBregval = DIRBregval Or GPIO1DirMask
+        If DIRBregval < &H10 Then
+            DC590B.FTDIsend("sSC0S" & DC590B.strReadBuffer.Substring(0, 2) & "S0" & Convert.ToString(DIRBregval, 16) & "p")
         Else
-            DC590B.FTDIsend("sSC0S" & DC590B.strReadBuffer.Substring(0, 2) & "S" & Convert.ToString(VRRCRregval, 16) & "p")
+            DC590B.FTDIsend("sSC0S" & DC590B.strReadBuffer.Substring(0, 2) & "S" & Convert.ToString(DIRBregval, 16) & "p")
         End If
         DC590B.FTDIsend("MI")
         'Check if data file for the OBDEREN3589-2 exists
@@ -68,7 +67,7 @@ Partial Public Class D35892
         Else
             commandLoadDefaults_Click(commandLoadDefaults, New System.EventArgs())
         End If
-        Timer1.Interval = 100 '100ms-read status every 100ms
+        Timer1.Interval = TimerInterval 'read status every 100ms
         Timer1.Enabled = True
 
     End Sub
@@ -183,16 +182,15 @@ Partial Public Class D35892
 
     Private Sub UpdateMeasuredValues()
 
-        Dim dummy As Integer
         'read VIN, 4 LDO, 3 Buck and Buck-Boost outputs back
         DC590B.FTDIsend("sS6ES1EsS6FQQQQQQQQQQRp")
         DC590B.FTDIreceive(22)
         'Check for DC590 Error Responses
         If DC590B.strReadBuffer.Substring(0, 1) = "X" Then
-            dummy = MessageBox.Show("Communications with OBDEREN3589-2 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Communications with OBDEREN3589-2 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End
         ElseIf DC590B.strReadBuffer.Substring(0, 1) = "N" Then
-            dummy = MessageBox.Show("OBDEREN3589-2 is not ACKing I2C transactions", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("OBDEREN3589-2 is not ACKing I2C transactions", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End
         End If
 
@@ -233,7 +231,7 @@ Partial Public Class D35892
         Dim IRQreadback As Byte
         IRQreadback = Convert.ToByte(IRQSTATbox.Text, 16)
         'test thermal shutdown bit
-        If (IRQreadback And &H80) <> 0 Then
+        If (IRQreadback And IRQTSDMask) <> 0 Then
             CheckIRQTSD.Text = "TSD = 1"
             CheckIRQTSD.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         Else
@@ -241,7 +239,7 @@ Partial Public Class D35892
             CheckIRQTSD.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         End If
         'test ldo hot bit
-        If (IRQreadback And &H40) <> 0 Then
+        If (IRQreadback And IRQHOTMask) <> 0 Then
             CheckIRQHOT.Text = "HOT = 1"
             CheckIRQHOT.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         Else
@@ -249,7 +247,7 @@ Partial Public Class D35892
             CheckIRQHOT.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         End If
         'test UVLO bit
-        If (IRQreadback And &H20) <> 0 Then
+        If (IRQreadback And IRQUVLOMask) <> 0 Then
             CheckIRQUVLO.Text = "UVLO = 1"
             CheckIRQUVLO.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         Else
@@ -257,7 +255,7 @@ Partial Public Class D35892
             CheckIRQUVLO.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         End If
         'test Near UV bit
-        If (IRQreadback And &H10) <> 0 Then
+        If (IRQreadback And IRQNearUVMask) <> 0 Then
             CheckIRQUV.Text = "Near UV = 1"
             CheckIRQUV.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         Else
@@ -265,7 +263,7 @@ Partial Public Class D35892
             CheckIRQUV.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         End If
         'test pgood short to ground bit
-        If (IRQreadback And &H8) <> 0 Then
+        If (IRQreadback And IRQPGSDMask) <> 0 Then
             CheckIRQPGOODSD.Text = "PGSD = 1"
             CheckIRQPGOODSD.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         Else
@@ -276,10 +274,10 @@ Partial Public Class D35892
 
 
     Private Sub ParsePGSTAT()
-        Dim libSTATServoreadback As Byte
-        libSTATServoreadback = Convert.ToByte(PGSTATbox.Text, 16)
+        Dim PGreadback As Byte
+        PGreadback = Convert.ToByte(PGSTATbox.Text, 16)
         'test LDO4 PG bit
-        If (libSTATServoreadback And &H80) <> 0 Then
+        If (PGreadback And PGLDO4Mask) <> 0 Then
             CheckPGSTATLDO4.Text = "LDO4 PG = 1"
             CheckPGSTATLDO4.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         Else
@@ -287,7 +285,7 @@ Partial Public Class D35892
             CheckPGSTATLDO4.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         End If
         'test LDO3 PG bit
-        If (libSTATServoreadback And &H40) <> 0 Then
+        If (PGreadback And PGLDO3Mask) <> 0 Then
             CheckPGSTATLDO3.Text = "LDO3 PG = 1"
             CheckPGSTATLDO3.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         Else
@@ -295,7 +293,7 @@ Partial Public Class D35892
             CheckPGSTATLDO3.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         End If
         'test LDO2 PG bit
-        If (libSTATServoreadback And &H20) <> 0 Then
+        If (PGreadback And PGLDO2Mask) <> 0 Then
             CheckPGSTATLDO2.Text = "LDO2 PG = 1"
             CheckPGSTATLDO2.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         Else
@@ -303,7 +301,7 @@ Partial Public Class D35892
             CheckPGSTATLDO2.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         End If
         'test BXBST PG bit
-        If (libSTATServoreadback And &H10) <> 0 Then
+        If (PGreadback And PGBBMask) <> 0 Then
             CheckPGSTATBB.Text = "B-B PG = 1"
             CheckPGSTATBB.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         Else
@@ -311,7 +309,7 @@ Partial Public Class D35892
             CheckPGSTATBB.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         End If
         'test BUCK 3 PG bit
-        If (libSTATServoreadback And &H8) <> 0 Then
+        If (PGreadback And PGBuck3Mask) <> 0 Then
             CheckPGSTATB3.Text = "Buck3 PG = 1"
             CheckPGSTATB3.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         Else
@@ -319,7 +317,7 @@ Partial Public Class D35892
             CheckPGSTATB3.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         End If
         'test BUCK 2 PG bit
-        If (libSTATServoreadback And &H4) <> 0 Then
+        If (PGreadback And PGBuck2Mask) <> 0 Then
             CheckPGSTATB2.Text = "Buck2 PG = 1"
             CheckPGSTATB2.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         Else
@@ -327,7 +325,7 @@ Partial Public Class D35892
             CheckPGSTATB2.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         End If
         'test BUCK 1 PG bit
-        If (libSTATServoreadback And &H2) <> 0 Then
+        If (PGreadback And PGBuck1Mask) <> 0 Then
             CheckPGSTATB1.Text = "Buck1 PG = 1"
             CheckPGSTATB1.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         Else
@@ -335,7 +333,7 @@ Partial Public Class D35892
             CheckPGSTATB1.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         End If
         'test LDO1 PG bit
-        If (libSTATServoreadback And &H1) <> 0 Then
+        If (PGreadback And PGLDO1Mask) <> 0 Then
             CheckPGSTATLDO1.Text = "LDO1 PG = 1"
             CheckPGSTATLDO1.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0FFC0)
         Else
@@ -355,16 +353,16 @@ Partial Public Class D35892
             l2dtv2 = Convert.ToByte(L2DTV2writeBox.Text, 16)
             'clear the two LDO4 bits, then set them
             If ComboxLDO4.SelectedIndex = 0 Then
-                l2dtv2 = &H9F And l2dtv2
-                l2dtv2 = &H40 Or l2dtv2
+                l2dtv2 = LDO428VANDMask And l2dtv2
+                l2dtv2 = LDO418VORMask Or l2dtv2
             ElseIf ComboxLDO4.SelectedIndex = 1 Then
-                l2dtv2 = &H9F And l2dtv2
-                l2dtv2 = &H20 Or l2dtv2
+                l2dtv2 = LDO428VANDMask And l2dtv2
+                l2dtv2 = LDO425VORMask Or l2dtv2
             ElseIf ComboxLDO4.SelectedIndex = 2 Then
-                l2dtv2 = &H9F And l2dtv2
+                l2dtv2 = LDO428VANDMask And l2dtv2
             ElseIf ComboxLDO4.SelectedIndex = 3 Then
-                l2dtv2 = &H9F And l2dtv2
-                l2dtv2 = &H60 Or l2dtv2
+                l2dtv2 = LDO428VANDMask And l2dtv2
+                l2dtv2 = LDO433VORMask Or l2dtv2
             End If
             'dont need length checks, but why take chances?
             If (l2dtv2 < &H10) Then
@@ -377,9 +375,7 @@ Partial Public Class D35892
 #End Region
 
     Private Sub cmdQSView_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdQSView.Click
-        Dim retval As Integer
-        Dim zero As Integer = 0
-        retval = FTDIinterface.ShellExecuteA(zero, "open", "http://www.vendor.example/search/searchResults.do?siteSearch=Search&siteCriteria=OBDEREN3589", CStr(0), CStr(0), 1)
+        FTDIinterface.ShellExecuteA(0, "open", "http://www.vendor.example/search/searchResults.do?siteSearch=Search&siteCriteria=OBDEREN3589", CStr(0), CStr(0), 1)
     End Sub
     Private Sub CommandAdvanced_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandAdvanced.Click
 
@@ -396,7 +392,6 @@ Partial Public Class D35892
     End Sub
     'reads back register values from OBDEREN3589
     Private Sub ReadAllRegisters()
-        Dim dummy As Integer
         'read values in the sequential read mode
         DC590B.FTDIsend("sS68S07sS69Q")
         DC590B.FTDIsend("sS68S10sS69Q")
@@ -415,10 +410,10 @@ Partial Public Class D35892
         DC590B.FTDIsend("sS68S13sS69Rp")
         DC590B.FTDIreceive(30)
         If DC590B.strReadBuffer.Substring(0, 1) = "X" Then
-            dummy = MessageBox.Show("Communications with OBDEREN3589-2 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Communications with OBDEREN3589-2 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End
         ElseIf DC590B.strReadBuffer.Substring(0, 1) = "N" Then
-            dummy = MessageBox.Show("OBDEREN3589-2 is not ACKing I2C transactions", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("OBDEREN3589-2 is not ACKing I2C transactions", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End
         End If
         SCR1readBox.Text = DC590B.strReadBuffer.Substring(0, 2)
@@ -439,15 +434,14 @@ Partial Public Class D35892
     End Sub
     'shows a messagebox on communications errors
     Public Sub TestFTDIStatus(ByVal size As Integer)
-        Dim dummy As Integer
-        If DC590B.FTDIreceive(CByte(size)) = "Read failed" Then
-            dummy = MessageBox.Show("OBDEREN3589-2 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        If DC590B.FTDIreceive(size) = "Read failed" Then
+            MessageBox.Show("OBDEREN3589-2 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End
         ElseIf DC590B.strReadBuffer.Substring(0, 1) = "X" Then
-            dummy = MessageBox.Show("Communications with OBDEREN3589-2 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Communications with OBDEREN3589-2 target board lost", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End
         ElseIf DC590B.strReadBuffer.Substring(0, 1) = "N" Then
-            dummy = MessageBox.Show("OBDEREN3589-2 is not ACKing I2C transactions", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("OBDEREN3589-2 is not ACKing I2C transactions", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End
         End If
     End Sub
@@ -499,7 +493,7 @@ Partial Public Class D35892
         Dim IRQBreadback As Byte
         'test InterruptFlag Pending
         IRQBreadback = Convert.ToByte(DC590B.strReadBuffer.Substring(0, 2), 16)
-        If (IRQBreadback And &H8) = 0 Then
+        If (IRQBreadback And GPIO1StatusMask) = 0 Then
             InterruptFlag.Text = "Interrupt Pending"
             InterruptFlag.BackColor = System.Drawing.ColorTranslator.FromOle(&HC0C0FF)
         Else
@@ -518,8 +512,8 @@ Partial Public Class D35892
         If eventSender.Checked Then
             If optBuck1Burst.Checked = True Then
                 Dim SCR1regval As Byte = Convert.ToByte(SCR1writeBox.Text, 16)
-                SCR1regval = &HFC And SCR1regval
-                SCR1regval = &H1 Or SCR1regval
+                SCR1regval = Buck1SkipMask And SCR1regval
+                SCR1regval = Buck1BurstMask Or SCR1regval
                 If (SCR1regval < &H10) Then
                     SCR1writeBox.Text = "0" & Convert.ToString(SCR1regval, 16)
                 Else
@@ -534,8 +528,8 @@ Partial Public Class D35892
         If eventSender.Checked Then
             If optBuck1Forced.Checked = True Then
                 Dim SCR1regval As Byte = Convert.ToByte(SCR1writeBox.Text, 16)
-                SCR1regval = &HFC And SCR1regval
-                SCR1regval = &H2 Or SCR1regval
+                SCR1regval = Buck1SkipMask And SCR1regval
+                SCR1regval = Buck1ContMask Or SCR1regval
                 If (SCR1regval < &H10) Then
                     SCR1writeBox.Text = "0" & Convert.ToString(SCR1regval, 16)
                 Else

@@ -8,7 +8,7 @@ Partial Class D35892
 	Private Sub updateknobs()
 		
 		' SCR1 bit 6 set is burst, clear is continuous, as optBBBurst_Click and optBBContinuous_Click write it.
-		If (Convert.ToByte(SCR1writeBox.Text, 16) And CByte(&H40)) Then
+		If (Convert.ToByte(SCR1writeBox.Text, 16) And BBBurstMask) Then
 			optBBBurst.Checked = True
 		Else
 			optBBContinuous.Checked = True
@@ -17,7 +17,7 @@ Partial Class D35892
 		' Each buck has a two-bit mode field in SCR1: 00 gives skip, high bit set gives forced (10
 		' or 11), and 01 gives burst.
 		If (Convert.ToByte(SCR1writeBox.Text, 16) And &H30) Then
-			If (Convert.ToByte(SCR1writeBox.Text, 16) And CByte(&H20)) Then
+			If (Convert.ToByte(SCR1writeBox.Text, 16) And Buck3ContMask) Then
 				optBuck3Forced.Checked = True
 			Else
 				optBuck3Burst.Checked = True
@@ -27,7 +27,7 @@ Partial Class D35892
 		End If
 		
 		If (Convert.ToByte(SCR1writeBox.Text, 16) And &HC) Then
-			If (Convert.ToByte(SCR1writeBox.Text, 16) And CByte(&H8)) Then
+			If (Convert.ToByte(SCR1writeBox.Text, 16) And Buck2ContMask) Then
 				optBuck2Forced.Checked = True
 			Else
 				optBuck2Burst.Checked = True
@@ -37,7 +37,7 @@ Partial Class D35892
 		End If
 		
 		If (Convert.ToByte(SCR1writeBox.Text, 16) And &H3) Then
-			If (Convert.ToByte(SCR1writeBox.Text, 16) And CByte(&H2)) Then
+			If (Convert.ToByte(SCR1writeBox.Text, 16) And Buck1ContMask) Then
 				optBuck1Forced.Checked = True
 			Else
 				optBuck1Burst.Checked = True
@@ -58,14 +58,14 @@ Partial Class D35892
 		Buck1NormDACslider_Change(Buck1NormDACslider.Value)
 		
 		' Bit 6 (64) selects phase index 1.
-		If (Convert.ToByte(B1DTV2writeBox.Text, 16) And 64) Then
+		If (Convert.ToByte(B1DTV2writeBox.Text, 16) And BuckPhase2) Then
 			ComboboxBuck1Phase.SelectedIndex = 1
 		Else
 			ComboboxBuck1Phase.SelectedIndex = 0
 		End If
 		
 		' Bit 5 (32) works in reverse: when set it selects frequency index 0.
-		If (Convert.ToByte(B1DTV2writeBox.Text, 16) And 32) Then
+		If (Convert.ToByte(B1DTV2writeBox.Text, 16) And BuckFreq1125) Then
 			ComboBoxBuck1Freq.SelectedIndex = 0
 		Else
 			ComboBoxBuck1Freq.SelectedIndex = 1
@@ -123,13 +123,13 @@ Partial Class D35892
 		Buck2NormDACslider.Value = 31 - (Convert.ToByte(B2DTV1writeBox.Text, 16) And &H1F)
 		Buck2NormDACslider_Change(Buck2NormDACslider.Value)
 		
-		If (Convert.ToByte(B2DTV2writeBox.Text, 16) And 64) Then
+		If (Convert.ToByte(B2DTV2writeBox.Text, 16) And BuckPhase2) Then
 			ComboBoxBuck2Phase.SelectedIndex = 1
 		Else
 			ComboBoxBuck2Phase.SelectedIndex = 0
 		End If
 		
-		If (Convert.ToByte(B2DTV2writeBox.Text, 16) And 32) Then
+		If (Convert.ToByte(B2DTV2writeBox.Text, 16) And BuckFreq1125) Then
 			ComboBoxBuck2Freq.SelectedIndex = 0
 		Else
 			ComboBoxBuck2Freq.SelectedIndex = 1
@@ -142,13 +142,13 @@ Partial Class D35892
 		Buck3NormDACslider.Value = 31 - (Convert.ToByte(B3DTV1writeBox.Text, 16) And &H1F)
 		Buck3NormDACslider_Change(Buck3NormDACslider.Value)
 		
-		If (Convert.ToByte(B3DTV2writeBox.Text, 16) And 64) Then
+		If (Convert.ToByte(B3DTV2writeBox.Text, 16) And BuckPhase2) Then
 			ComboBoxBuck3Phase.SelectedIndex = 1
 		Else
 			ComboBoxBuck3Phase.SelectedIndex = 0
 		End If
 		
-		If (Convert.ToByte(B3DTV2writeBox.Text, 16) And 32) Then
+		If (Convert.ToByte(B3DTV2writeBox.Text, 16) And BuckFreq1125) Then
 			ComboBoxBuck3Freq.SelectedIndex = 0
 		Else
 			ComboBoxBuck3Freq.SelectedIndex = 1
@@ -276,7 +276,7 @@ Partial Class D35892
 		Dim newval As Byte
 		' Only the low 5 bits (the DAC code) are replaced. The upper 3 bits of the register are
 		' kept.
-		newval = (SPCode And &H1F) Or (Convert.ToByte(B1DTV1writeBox.Text, 16) And &HE0)
+		newval = (SPCode And &H1F) Or (Convert.ToByte(B1DTV1writeBox.Text, 16) And DTVClearMask)
 		' Pads to two hex digits, e.g. 5 gives "05", because the text goes into the send command
 		' as is. The output is lowercase, so "1A" turns into "1a", which counts as a change and
 		' fires TextChanged.
@@ -301,7 +301,7 @@ Partial Class D35892
 		Buck1STBYSetBox.Text = CStr(System.Math.Round(ResistorValues35892.Vout1Mult * (CSng(Buck1STBYVrefBox.Text) / 1000), 4))
 		
 		Dim newval As Byte
-		newval = (SPCode And &H1F) Or (Convert.ToByte(B1DTV2writeBox.Text, 16) And &HE0)
+		newval = (SPCode And &H1F) Or (Convert.ToByte(B1DTV2writeBox.Text, 16) And DTVClearMask)
 		If (newval < &H10) Then
 			B1DTV2writeBox.Text = "0" & Convert.ToString(newval, 16)
 		Else
@@ -325,7 +325,7 @@ Partial Class D35892
 		Buck2NORMSetBox.Text = CStr(System.Math.Round(ResistorValues35892.Vout2Mult * (CSng(Buck2NORMVrefBox.Text) / 1000), 4))
 		
 		Dim newval As Byte
-		newval = (SPCode And &H1F) Or (Convert.ToByte(B2DTV1writeBox.Text, 16) And &HE0)
+		newval = (SPCode And &H1F) Or (Convert.ToByte(B2DTV1writeBox.Text, 16) And DTVClearMask)
 		If (newval < &H10) Then
 			B2DTV1writeBox.Text = "0" & Convert.ToString(newval, 16)
 		Else
@@ -347,7 +347,7 @@ Partial Class D35892
 		Buck2STBYSetBox.Text = CStr(System.Math.Round(ResistorValues35892.Vout2Mult * (CSng(Buck2STBYVrefBox.Text) / 1000), 4))
 		
 		Dim newval As Byte
-		newval = (SPCode And &H1F) Or (Convert.ToByte(B2DTV2writeBox.Text, 16) And &HE0)
+		newval = (SPCode And &H1F) Or (Convert.ToByte(B2DTV2writeBox.Text, 16) And DTVClearMask)
 		If (newval < &H10) Then
 			B2DTV2writeBox.Text = "0" & Convert.ToString(newval, 16)
 		Else
@@ -370,7 +370,7 @@ Partial Class D35892
 		Buck3NORMSetBox.Text = CStr(System.Math.Round(ResistorValues35892.Vout3Mult * (CSng(Buck3NORMVrefBox.Text) / 1000), 4))
 		
 		Dim newval As Byte
-		newval = (SPCode And &H1F) Or (Convert.ToByte(B3DTV1writeBox.Text, 16) And &HE0)
+		newval = (SPCode And &H1F) Or (Convert.ToByte(B3DTV1writeBox.Text, 16) And DTVClearMask)
 		If (newval < &H10) Then
 			B3DTV1writeBox.Text = "0" & Convert.ToString(newval, 16)
 		Else
@@ -392,7 +392,7 @@ Partial Class D35892
 		Buck3STBYSetBox.Text = CStr(System.Math.Round(ResistorValues35892.Vout3Mult * (CSng(Buck3STBYVrefBox.Text) / 1000), 4))
 		
 		Dim newval As Byte
-		newval = (SPCode And &H1F) Or (Convert.ToByte(B3DTV2writeBox.Text, 16) And &HE0)
+		newval = (SPCode And &H1F) Or (Convert.ToByte(B3DTV2writeBox.Text, 16) And DTVClearMask)
 		If (newval < &H10) Then
 			B3DTV2writeBox.Text = "0" & Convert.ToString(newval, 16)
 		Else
@@ -415,7 +415,7 @@ Partial Class D35892
 		LDO2NORMSetBox.Text = CStr(System.Math.Round(ResistorValues35892.Vout6Mult * (CSng(LDO2NormVrefBox.Text) / 1000), 4))
 		
 		Dim newval As Byte
-		newval = (SPCode And &H1F) Or (Convert.ToByte(L2DTV1writeBox.Text, 16) And &HE0)
+		newval = (SPCode And &H1F) Or (Convert.ToByte(L2DTV1writeBox.Text, 16) And DTVClearMask)
 		If (newval < &H10) Then
 			L2DTV1writeBox.Text = "0" & Convert.ToString(newval, 16)
 		Else
@@ -437,7 +437,7 @@ Partial Class D35892
 		LDO2STBYSetBox.Text = CStr(System.Math.Round(ResistorValues35892.Vout6Mult * (CSng(LDO2STBYVrefBox.Text) / 1000), 4))
 		
 		Dim newval As Byte
-		newval = (SPCode And &H1F) Or (Convert.ToByte(L2DTV2writeBox.Text, 16) And &HE0)
+		newval = (SPCode And &H1F) Or (Convert.ToByte(L2DTV2writeBox.Text, 16) And DTVClearMask)
 		If (newval < &H10) Then
 			L2DTV2writeBox.Text = "0" & Convert.ToString(newval, 16)
 		Else
@@ -584,31 +584,31 @@ Partial Class D35892
 	Private Sub CheckLDO4OnOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckLDO4OnOff.Click
 		
 
-		Dim mystring As String
-		Dim mybyte As Byte
-		mybyte = Convert.ToByte(OVENwriteBox.Text, 16)
+		Dim OVENhex As String
+		Dim OVENregval As Byte
+		OVENregval = Convert.ToByte(OVENwriteBox.Text, 16)
 		If (CheckLDO4OnOff.Checked) Then
-			mybyte = mybyte Or &H40S
+			OVENregval = OVENregval Or &H40
 		Else
-			mybyte = mybyte And &HBFS
+			OVENregval = OVENregval And &HBF
 		End If
 		
 		' Padded to two uppercase hex digits.
-		If (mybyte) < &H10 Then
-			mystring = String.Concat("0", Convert.ToString(mybyte, 16).ToUpper)
+		If OVENregval < &H10 Then
+			OVENhex = String.Concat("0", Convert.ToString(OVENregval, 16).ToUpper)
 		Else
-			mystring = Convert.ToString(mybyte, 16).ToUpper
+			OVENhex = Convert.ToString(OVENregval, 16).ToUpper
 		End If
 		
 		' With auto-update on, this assignment sends the value through OVENwriteBox_TextChanged.
 		' WinForms raises no TextChanged when the text is unchanged, e.g. when bit 6 already held
 		' the new state.
-		OVENwriteBox.Text = mystring
+		OVENwriteBox.Text = OVENhex
 		
 		' With auto-update off, TextChanged sends nothing, so this method sends its own command
 		' string.
 		If checkAutoUpdateCommand.Checked = False Then
-			DC590B.FTDIsend(String.Concat("sS68S10S", mystring, "pZ"))
+			DC590B.FTDIsend(String.Concat("sS68S10S", OVENhex, "pZ"))
 			TestFTDIStatus(1)
 		End If
 	End Sub
@@ -619,41 +619,41 @@ Partial Class D35892
 	''' file name resolves against the process working directory.
 	''' </summary>
 	Private Sub CommandStoreCurrent_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandStoreCurrent.Click
-		Dim monitorBinaryFormatter As Runtime.Serialization.Formatters.Binary.BinaryFormatter
-		Dim monitorStream As System.IO.Stream
-		Dim xP As New OBDEREN35892PersistentData
+		Dim BinaryFormatter As Runtime.Serialization.Formatters.Binary.BinaryFormatter
+		Dim FileStream As System.IO.Stream
+		Dim Writer As New OBDEREN35892PersistentData
 		
-		monitorStream = New System.IO.FileStream("OBDEREN35892Data.dat", System.IO.FileMode.OpenOrCreate)
-		monitorBinaryFormatter = New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+		FileStream = New System.IO.FileStream("OBDEREN35892Data.dat", System.IO.FileMode.OpenOrCreate)
+		BinaryFormatter = New Runtime.Serialization.Formatters.Binary.BinaryFormatter
 		
 		
 		'save current register values
-		xP.SCR1regval = SCR1writeBox.Text
-		xP.OVENregval = OVENwriteBox.Text
-		xP.SCR2regval = SCR2writeBox.Text
-		xP.VCCRregval = VCCRwriteBox.Text
-		xP.B1DTV1regval = B1DTV1writeBox.Text
-		xP.B1DTV2regval = B1DTV2writeBox.Text
-		xP.VRRCRregval = VRRCRwriteBox.Text
-		xP.B2DTV1regval = B2DTV1writeBox.Text
-		xP.B2DTV2regval = B2DTV2writeBox.Text
-		xP.B3DTV1regval = B3DTV1writeBox.Text
-		xP.B3DTV2regval = B3DTV2writeBox.Text
-		xP.L2DTV1regval = L2DTV1writeBox.Text
-		xP.L2DTV2regval = L2DTV2writeBox.Text
+		Writer.SCR1regval = SCR1writeBox.Text
+		Writer.OVENregval = OVENwriteBox.Text
+		Writer.SCR2regval = SCR2writeBox.Text
+		Writer.VCCRregval = VCCRwriteBox.Text
+		Writer.B1DTV1regval = B1DTV1writeBox.Text
+		Writer.B1DTV2regval = B1DTV2writeBox.Text
+		Writer.VRRCRregval = VRRCRwriteBox.Text
+		Writer.B2DTV1regval = B2DTV1writeBox.Text
+		Writer.B2DTV2regval = B2DTV2writeBox.Text
+		Writer.B3DTV1regval = B3DTV1writeBox.Text
+		Writer.B3DTV2regval = B3DTV2writeBox.Text
+		Writer.L2DTV1regval = L2DTV1writeBox.Text
+		Writer.L2DTV2regval = L2DTV2writeBox.Text
 		
 		'save current resistor values
-		ResistorValues35892.StoreCurrentResistorValues(xP)
-		xP.UpdateCommand = checkAutoUpdateCommand.Checked
-		xP.UpdateStatus = checkAutoUpdateStatus.Checked
-		xP.ShutdownSave = OptShutdownStoreCurrent.Checked
+		ResistorValues35892.StoreCurrentResistorValues(Writer)
+		Writer.UpdateCommand = checkAutoUpdateCommand.Checked
+		Writer.UpdateStatus = checkAutoUpdateStatus.Checked
+		Writer.ShutdownSave = OptShutdownStoreCurrent.Checked
 		' SaveConfig is filled from the startup-load option.
-		xP.SaveConfig = OptStartupLoadStored.Checked
+		Writer.SaveConfig = OptStartupLoadStored.Checked
 		
 		
 		' Every field is filled before serializing. The file holds only what was assigned above.
-		monitorBinaryFormatter.Serialize(monitorStream, xP)
-		monitorStream.Close()
+		BinaryFormatter.Serialize(FileStream, Writer)
+		FileStream.Close()
 	End Sub
 	Private Sub D3589_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 		' The save comes first, before the helper forms it reads from are closed.

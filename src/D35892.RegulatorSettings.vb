@@ -14,7 +14,7 @@ Partial Public Class D35892
                 ' box must already hold a valid byte before any click.
                 st = Convert.ToByte(Me.SCR1writeBox.Text, 16)
                 ' Skip is 00 in bits 1:0, so clearing them is enough, for example 7B And FC = 78.
-                st = &HFCS And st ' set last 2 bits to 00.
+                st = Buck1SkipMask And st ' set last 2 bits to 00.
                 ' write new SCR1 register setting
                 If st < &H10S Then
                     ' Convert.ToString(st, 16) drops the leading zero, so a "0" is added to keep
@@ -38,9 +38,9 @@ Partial Public Class D35892
             ' back unchanged.
             st = Convert.ToByte(B1DTV2writeBox.Text, 16) 'record existing register settings
             If ComboBoxBuck1Freq.SelectedIndex = 0 Then
-                st = &H20S Or st
+                st = BuckFreq1125 Or st
             ElseIf ComboBoxBuck1Freq.SelectedIndex = 1 Then
-                st = &HDFS And st
+                st = BuckFreq225 And st
             End If
 
 
@@ -61,8 +61,8 @@ Partial Public Class D35892
                 st = Convert.ToByte(SCR1writeBox.Text, 16) ' Record existing SCR1 register settings
                 ' Clearing bits 3:2 first stops a previous forced setting (10) from being ORed
                 ' into 11. For example, 08 And F3 = 00, then Or 04 = 04.
-                st = &HF3S And st
-                st = &H4S Or st
+                st = Buck2SkipMask And st
+                st = Buck2BurstMask Or st
                 ' Write new SCR1 register setting
                 If st < &H10S Then
                     SCR1writeBox.Text = "0" & Convert.ToString(st, 16)
@@ -82,16 +82,16 @@ Partial Public Class D35892
             If ComboBoxBuck1Slew.SelectedIndex = 0 Then
                 ' The selected index goes into bits 1:0 unchanged, so the four entries must stay
                 ' in register order. For example, 0F with index 2 becomes 0C, then 0E.
-                st = &HFCS And st
+                st = ClearBuck1DynSlewMask And st
             ElseIf ComboBoxBuck1Slew.SelectedIndex = 1 Then
-                st = &HFCS And st
-                st = &H1S Or st
+                st = ClearBuck1DynSlewMask And st
+                st = SetBuck1DynSlew175 Or st
             ElseIf ComboBoxBuck1Slew.SelectedIndex = 2 Then
-                st = &HFCS And st
-                st = &H2S Or st
+                st = ClearBuck1DynSlewMask And st
+                st = SetBuck1DynSlew35 Or st
             ElseIf ComboBoxBuck1Slew.SelectedIndex = 3 Then
-                st = &HFCS And st
-                st = &H3S Or st
+                st = ClearBuck1DynSlewMask And st
+                st = SetBuck1DynSlew7 Or st
             End If
 
             ' write new VRRCR register setting
@@ -111,9 +111,9 @@ Partial Public Class D35892
             ' and bit 5 (frequency) is left alone.
             st = Convert.ToByte(B1DTV2writeBox.Text, 16)
             If ComboboxBuck1Phase.SelectedIndex = 0 Then
-                st = &HBFS And st
+                st = BuckPhase1 And st
             ElseIf ComboboxBuck1Phase.SelectedIndex = 1 Then
-                st = &H40S Or st
+                st = BuckPhase2 Or st
             End If
 
             ' write new B1DTV2 register setting
@@ -185,8 +185,8 @@ Partial Public Class D35892
                 st = Convert.ToByte(SCR1writeBox.Text, 16)
                 ' Forced is 10 in bits 3:2, so the field is cleared before 08 is ORed in. For
                 ' example, 04 becomes 00, then 08.
-                st = &HF3S And st
-                st = &H8S Or st
+                st = Buck2SkipMask And st
+                st = Buck2ContMask Or st
                 ' Write new SCR1 register setting
                 If st < &H10S Then
                     SCR1writeBox.Text = "0" & Convert.ToString(st, 16)
@@ -205,7 +205,7 @@ Partial Public Class D35892
                 st = Convert.ToByte(SCR1writeBox.Text, 16)
                 ' Skip is 00 in bits 3:2, so clearing them is the whole change, for example 0D And
                 ' F3 = 01.
-                st = &HF3S And st
+                st = Buck2SkipMask And st
                 ' write new SCR1 register setting
                 If st < &H10S Then
                     SCR1writeBox.Text = "0" & Convert.ToString(st, 16)
@@ -226,9 +226,9 @@ Partial Public Class D35892
             ' Buck2 uses the same bit 5 frequency rule in its own register B2DTV2.
             st = Convert.ToByte(B2DTV2writeBox.Text, 16)
             If Me.ComboBoxBuck2Freq.SelectedIndex = 0 Then
-                st = &H20S Or st
+                st = BuckFreq1125 Or st
             ElseIf Me.ComboBoxBuck2Freq.SelectedIndex = 1 Then
-                st = &HDFS And st
+                st = BuckFreq225 And st
             End If
 
             ' write new B2DTV2 register setting
@@ -246,9 +246,9 @@ Partial Public Class D35892
             Dim st As Byte
             st = Convert.ToByte(B2DTV2writeBox.Text, 16)
             If Me.ComboBoxBuck2Phase.SelectedIndex = 0 Then
-                st = &HBFS And st
+                st = BuckPhase1 And st
             ElseIf Me.ComboBoxBuck2Phase.SelectedIndex = 1 Then
-                st = &H40S Or st
+                st = BuckPhase2 Or st
             End If
 
             ' write new B2DTV2 register setting
@@ -268,16 +268,16 @@ Partial Public Class D35892
             If ComboBoxBuck2Slew.SelectedIndex = 0 Then
                 ' The index is shifted into bits 3:2. Index 3 gives 0C, and 01 with index 1
                 ' becomes 05.
-                st = &HF3S And st
+                st = ClearBuck2DynSlewMask And st
             ElseIf ComboBoxBuck2Slew.SelectedIndex = 1 Then
-                st = &HF3S And st
-                st = &H4S Or st
+                st = ClearBuck2DynSlewMask And st
+                st = SetBuck2DynSlew175 Or st
             ElseIf ComboBoxBuck2Slew.SelectedIndex = 2 Then
-                st = &HF3S And st
-                st = &H8S Or st
+                st = ClearBuck2DynSlewMask And st
+                st = SetBuck2DynSlew35 Or st
             ElseIf ComboBoxBuck2Slew.SelectedIndex = 3 Then
-                st = &HF3S And st
-                st = &HCS Or st
+                st = ClearBuck2DynSlewMask And st
+                st = SetBuck2DynSlew7 Or st
             End If
 
             ' write new VRRCR register setting
@@ -339,8 +339,8 @@ Partial Public Class D35892
                 st = Convert.ToByte(SCR1writeBox.Text, 16)
                 ' The Buck3 mode sits in bits 5:4, so CF clears it before burst (10) is set. For
                 ' example, 25 becomes 05, then 15.
-                st = &HCFS And st
-                st = &H10S Or st
+                st = Buck3SkipMask And st
+                st = Buck3BurstMask Or st
                 ' write new SCR1 register setting
                 If st < &H10S Then
                     SCR1writeBox.Text = "0" & Convert.ToString(st, 16)
@@ -355,9 +355,9 @@ Partial Public Class D35892
             If optBuck3Forced.Checked Then
                 Dim st As Byte
                 st = Convert.ToByte(SCR1writeBox.Text, 16)
-                st = &HCFS And st
+                st = Buck3SkipMask And st
                 ' Forced writes 10 into bits 5:4, so 0A becomes 2A.
-                st = &H20S Or st
+                st = Buck3ContMask Or st
                 ' write new SCR1 register setting
                 If st < &H10S Then
                     SCR1writeBox.Text = "0" & Convert.ToString(st, 16)
@@ -374,7 +374,7 @@ Partial Public Class D35892
                 st = Convert.ToByte(SCR1writeBox.Text, 16)
                 ' Skip leaves bits 5:4 at 00. The result can fall below 10, which is why the
                 ' padding branch matters, for example 1A becomes 0A.
-                st = &HCFS And st
+                st = Buck3SkipMask And st
                 ' write new scr1 register setting
                 If st < &H10S Then
                     SCR1writeBox.Text = "0" & Convert.ToString(st, 16)
@@ -395,9 +395,9 @@ Partial Public Class D35892
             ' B2DTV2.
             st = Convert.ToByte(B3DTV2writeBox.Text, 16)
             If ComboBoxBuck3Freq.SelectedIndex = 0 Then
-                st = &H20S Or st
+                st = BuckFreq1125 Or st
             ElseIf ComboBoxBuck3Freq.SelectedIndex = 1 Then
-                st = &HDFS And st
+                st = BuckFreq225 And st
             End If
 
             ' write new B3DTV2 register setting
@@ -417,12 +417,9 @@ Partial Public Class D35892
             Dim st As Byte
             st = Convert.ToByte(B3DTV2writeBox.Text, 16)
             If ComboBoxBuck3Phase.SelectedIndex = 0 Then
-                st = &HBFS And st
+                st = BuckPhase1 And st
             ElseIf ComboBoxBuck3Phase.SelectedIndex = 1 Then
-                ' This reads the box again, but it gives the same value read just above, so the
-                ' result only depends on the OR.
-                st = Convert.ToByte(B3DTV2writeBox.Text, 16)
-                st = &H40S Or st
+                st = BuckPhase2 Or st
             End If
 
             ' write new B3DTV2 register setting
@@ -445,16 +442,16 @@ Partial Public Class D35892
             If ComboBoxBuck3Slew.SelectedIndex = 0 Then
                 ' The index is shifted into bits 5:4. Index 2 gives 20, and 3F with index 1
                 ' becomes 1F.
-                st = &HCFS And st
+                st = ClearBuck3DynSlewMask And st
             ElseIf ComboBoxBuck3Slew.SelectedIndex = 1 Then
-                st = &HCFS And st
-                st = &H10S Or st
+                st = ClearBuck3DynSlewMask And st
+                st = SetBuck3DynSlew175 Or st
             ElseIf ComboBoxBuck3Slew.SelectedIndex = 2 Then
-                st = &HCFS And st
-                st = &H20S Or st
+                st = ClearBuck3DynSlewMask And st
+                st = SetBuck3DynSlew35 Or st
             ElseIf ComboBoxBuck3Slew.SelectedIndex = 3 Then
-                st = &HCFS And st
-                st = &H30S Or st
+                st = ClearBuck3DynSlewMask And st
+                st = SetBuck3DynSlew7 Or st
             End If
 
             ' write new VRRCR register setting
@@ -524,7 +521,7 @@ Partial Public Class D35892
                 st = Convert.ToByte(SCR1writeBox.Text, 16)
                 ' BB mode is a single bit, 6. Burst sets it, for example 05 becomes 45, and the
                 ' bucks' mode fields stay the same.
-                st = &H40S Or st
+                st = BBBurstMask Or st
                 ' write new SCR1 register setting
                 If st < &H10S Then
                     SCR1writeBox.Text = "0" & Convert.ToString(st, 16)
@@ -540,7 +537,7 @@ Partial Public Class D35892
                 Dim st As Byte
                 st = Convert.ToByte(SCR1writeBox.Text, 16)
                 ' Continuous clears bit 6, for example 45 becomes 05.
-                st = &HBFS And st
+                st = BBContMask And st
                 ' write new SCR1 register setting
                 If st < &H10S Then
                     SCR1writeBox.Text = "0" & Convert.ToString(st, 16)
@@ -564,18 +561,18 @@ Partial Public Class D35892
             st = Convert.ToByte(VRRCRwriteBox.Text, 16)
             ' modify existing register bits which correspond to LDO2 slew rate selection
             If ComboBoxLDO2Slew.SelectedIndex = 0 Then
-                st = &H3FS And st
+                st = ClearLDO2DynSlewMask And st
             ElseIf ComboBoxLDO2Slew.SelectedIndex = 1 Then
-                st = &H3FS And st
-                st = &H40S Or st
+                st = ClearLDO2DynSlewMask And st
+                st = SetLDO2DynSlew175 Or st
             ElseIf ComboBoxLDO2Slew.SelectedIndex = 2 Then
-                st = &H3FS And st
-                st = &H80S Or st
+                st = ClearLDO2DynSlewMask And st
+                st = SetLDO2DynSlew35 Or st
             ElseIf ComboBoxLDO2Slew.SelectedIndex = 3 Then
-                st = &H3FS And st
+                st = ClearLDO2DynSlewMask And st
                 ' Index 3 gives C0, so 12 becomes D2. The result is then 10 or more and never
                 ' padded.
-                st = &HC0S Or st
+                st = SetLDO2DynSlew7 Or st
             End If
 
             ' write new VRRCR register setting

@@ -153,7 +153,7 @@ Partial Public Class D35892
     ''' </summary>
     Private Const Reg3589SCR1Def As String = "00"
     Public Const Reg3589OVEN As String = "10"
-    Private Const reg3589OVENDef As String = "00"
+    Private Const Reg3589OVENDef As String = "00"
     Private Const Reg3589SCR2 As String = "12"
     Private Const Reg3589SCR2Def As String = "00"
     Private Const Reg3589VCCR As String = "20"
@@ -211,7 +211,7 @@ Partial Public Class D35892
     ''' These give one bit per output, from LDO1 in bit 0 up to LDO4 in bit 7. The PGSTAT masks
     ''' further down hold the same values under other names.
     ''' </summary>
-    Private Const LD01PGoodMask As Byte = &H1
+    Private Const LDO1PGoodMask As Byte = &H1
     Private Const Buck1PGoodMask As Byte = &H2
     Private Const Buck2PGoodMask As Byte = &H4
     Private Const Buck3PGoodMask As Byte = &H8
@@ -277,7 +277,7 @@ Partial Public Class D35892
     ''' keeps bit 6 alone.
     ''' </summary>
     Private Const BuckPhase1 As Byte = &HBF     '180 Degrees Out of Phase
-    Private Const Buckphase2 As Byte = &H40     'Buck 1 Leads Buck 2 by 90 Degrees.
+    Private Const BuckPhase2 As Byte = &H40     'Buck 1 Leads Buck 2 by 90 Degrees.
 
     ''' <summary>
     ''' This is the same AND/OR pairing on bit 5: &amp;HDF is ANDed to clear it and &amp;H20 is ORed
