@@ -23,28 +23,28 @@ Partial Class AdvancedSettingsForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.cmdOK = New System.Windows.Forms.Button()
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox5 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox6 = New System.Windows.Forms.CheckBox()
+        Me.B1PGOODslewCheckBox = New System.Windows.Forms.CheckBox()
+        Me.PGOODTimeoutCheckBox = New System.Windows.Forms.CheckBox()
+        Me.B1Waitfor300mVCheckBox = New System.Windows.Forms.CheckBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.CheckBox7 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox8 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox9 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox10 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox11 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox12 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox4 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox13 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox14 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox15 = New System.Windows.Forms.CheckBox()
+        Me.dvdtComboBox = New System.Windows.Forms.ComboBox()
+        Me.B2Waitfor300mVCheckBox = New System.Windows.Forms.CheckBox()
+        Me.B3Waitfor300mVCheckBox = New System.Windows.Forms.CheckBox()
+        Me.BBWaitfor300mVCheckBox = New System.Windows.Forms.CheckBox()
+        Me.LDO2Waitfor300mVCheckBox = New System.Windows.Forms.CheckBox()
+        Me.LDO3Waitfor300mVCheckBox = New System.Windows.Forms.CheckBox()
+        Me.LDO4Waitfor300mVCheckBox = New System.Windows.Forms.CheckBox()
+        Me.B2PGOODslewCheckBox = New System.Windows.Forms.CheckBox()
+        Me.B3PGOODslewCheckBox = New System.Windows.Forms.CheckBox()
+        Me.LDO2PGOODslewCheckBox = New System.Windows.Forms.CheckBox()
+        Me.LDO2KeepAliveCheckBox = New System.Windows.Forms.CheckBox()
+        Me.B3KeepAliveCheckBox = New System.Windows.Forms.CheckBox()
+        Me.B2KeepAliveCheckBox = New System.Windows.Forms.CheckBox()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.CheckBox16 = New System.Windows.Forms.CheckBox()
+        Me.B1KeepAliveCheckBox = New System.Windows.Forms.CheckBox()
         Me.SuspendLayout()
         '
         'cmdOK
@@ -62,35 +62,35 @@ Partial Class AdvancedSettingsForm
         Me.cmdOK.Text = "OK"
         Me.cmdOK.UseVisualStyleBackColor = False
         '
-        'CheckBox1
+        'B1PGOODslewCheckBox
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(161, 62)
-        Me.CheckBox1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(133, 57)
-        Me.CheckBox1.TabIndex = 8
-        Me.CheckBox1.Text = "Buck 1: PGOOD not forced low while slewing"
-        Me.CheckBox1.UseVisualStyleBackColor = True
+        Me.B1PGOODslewCheckBox.Location = New System.Drawing.Point(161, 62)
+        Me.B1PGOODslewCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.B1PGOODslewCheckBox.Name = "B1PGOODslewCheckBox"
+        Me.B1PGOODslewCheckBox.Size = New System.Drawing.Size(133, 57)
+        Me.B1PGOODslewCheckBox.TabIndex = 8
+        Me.B1PGOODslewCheckBox.Text = "Buck 1: PGOOD not forced low while slewing"
+        Me.B1PGOODslewCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox5
+        'PGOODTimeoutCheckBox
         '
-        Me.CheckBox5.Location = New System.Drawing.Point(12, 158)
-        Me.CheckBox5.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox5.Name = "CheckBox5"
-        Me.CheckBox5.Size = New System.Drawing.Size(136, 66)
-        Me.CheckBox5.TabIndex = 12
-        Me.CheckBox5.Text = "Enable PGOOD Timeout Hard Shutdown"
-        Me.CheckBox5.UseVisualStyleBackColor = True
+        Me.PGOODTimeoutCheckBox.Location = New System.Drawing.Point(12, 158)
+        Me.PGOODTimeoutCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.PGOODTimeoutCheckBox.Name = "PGOODTimeoutCheckBox"
+        Me.PGOODTimeoutCheckBox.Size = New System.Drawing.Size(136, 66)
+        Me.PGOODTimeoutCheckBox.TabIndex = 12
+        Me.PGOODTimeoutCheckBox.Text = "Enable PGOOD Timeout Hard Shutdown"
+        Me.PGOODTimeoutCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox6
+        'B1Waitfor300mVCheckBox
         '
-        Me.CheckBox6.Location = New System.Drawing.Point(321, 68)
-        Me.CheckBox6.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox6.Name = "CheckBox6"
-        Me.CheckBox6.Size = New System.Drawing.Size(156, 44)
-        Me.CheckBox6.TabIndex = 13
-        Me.CheckBox6.Text = "Buck 1: Wait for Output < 300mV"
-        Me.CheckBox6.UseVisualStyleBackColor = True
+        Me.B1Waitfor300mVCheckBox.Location = New System.Drawing.Point(321, 68)
+        Me.B1Waitfor300mVCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.B1Waitfor300mVCheckBox.Name = "B1Waitfor300mVCheckBox"
+        Me.B1Waitfor300mVCheckBox.Size = New System.Drawing.Size(156, 44)
+        Me.B1Waitfor300mVCheckBox.TabIndex = 13
+        Me.B1Waitfor300mVCheckBox.Text = "Buck 1: Wait for Output < 300mV"
+        Me.B1Waitfor300mVCheckBox.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -132,137 +132,137 @@ Partial Class AdvancedSettingsForm
         Me.Label4.Text = "Use PGOOD Timeout"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'ComboBox1
+        'dvdtComboBox
         '
-        Me.ComboBox1.AllowDrop = True
-        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Items.AddRange(New Object() {"1ns", "2ns", "4ns", "8ns"})
-        Me.ComboBox1.Location = New System.Drawing.Point(12, 80)
-        Me.ComboBox1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(120, 24)
-        Me.ComboBox1.TabIndex = 23
+        Me.dvdtComboBox.AllowDrop = True
+        Me.dvdtComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.dvdtComboBox.FormattingEnabled = True
+        Me.dvdtComboBox.Items.AddRange(New Object() {"1ns", "2ns", "4ns", "8ns"})
+        Me.dvdtComboBox.Location = New System.Drawing.Point(12, 80)
+        Me.dvdtComboBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.dvdtComboBox.Name = "dvdtComboBox"
+        Me.dvdtComboBox.Size = New System.Drawing.Size(120, 24)
+        Me.dvdtComboBox.TabIndex = 23
         '
-        'CheckBox7
+        'B2Waitfor300mVCheckBox
         '
-        Me.CheckBox7.Location = New System.Drawing.Point(321, 118)
-        Me.CheckBox7.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox7.Name = "CheckBox7"
-        Me.CheckBox7.Size = New System.Drawing.Size(156, 44)
-        Me.CheckBox7.TabIndex = 24
-        Me.CheckBox7.Text = "Buck 2: Wait for Output < 300mV"
-        Me.CheckBox7.UseVisualStyleBackColor = True
+        Me.B2Waitfor300mVCheckBox.Location = New System.Drawing.Point(321, 118)
+        Me.B2Waitfor300mVCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.B2Waitfor300mVCheckBox.Name = "B2Waitfor300mVCheckBox"
+        Me.B2Waitfor300mVCheckBox.Size = New System.Drawing.Size(156, 44)
+        Me.B2Waitfor300mVCheckBox.TabIndex = 24
+        Me.B2Waitfor300mVCheckBox.Text = "Buck 2: Wait for Output < 300mV"
+        Me.B2Waitfor300mVCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox8
+        'B3Waitfor300mVCheckBox
         '
-        Me.CheckBox8.Location = New System.Drawing.Point(321, 169)
-        Me.CheckBox8.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox8.Name = "CheckBox8"
-        Me.CheckBox8.Size = New System.Drawing.Size(156, 44)
-        Me.CheckBox8.TabIndex = 25
-        Me.CheckBox8.Text = "Buck 3: Wait for Output < 300mV"
-        Me.CheckBox8.UseVisualStyleBackColor = True
+        Me.B3Waitfor300mVCheckBox.Location = New System.Drawing.Point(321, 169)
+        Me.B3Waitfor300mVCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.B3Waitfor300mVCheckBox.Name = "B3Waitfor300mVCheckBox"
+        Me.B3Waitfor300mVCheckBox.Size = New System.Drawing.Size(156, 44)
+        Me.B3Waitfor300mVCheckBox.TabIndex = 25
+        Me.B3Waitfor300mVCheckBox.Text = "Buck 3: Wait for Output < 300mV"
+        Me.B3Waitfor300mVCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox9
+        'BBWaitfor300mVCheckBox
         '
-        Me.CheckBox9.Location = New System.Drawing.Point(321, 219)
-        Me.CheckBox9.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox9.Name = "CheckBox9"
-        Me.CheckBox9.Size = New System.Drawing.Size(173, 44)
-        Me.CheckBox9.TabIndex = 26
-        Me.CheckBox9.Text = "BuckBoost: Wait for Output < 300mV"
-        Me.CheckBox9.UseVisualStyleBackColor = True
+        Me.BBWaitfor300mVCheckBox.Location = New System.Drawing.Point(321, 219)
+        Me.BBWaitfor300mVCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.BBWaitfor300mVCheckBox.Name = "BBWaitfor300mVCheckBox"
+        Me.BBWaitfor300mVCheckBox.Size = New System.Drawing.Size(173, 44)
+        Me.BBWaitfor300mVCheckBox.TabIndex = 26
+        Me.BBWaitfor300mVCheckBox.Text = "BuckBoost: Wait for Output < 300mV"
+        Me.BBWaitfor300mVCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox10
+        'LDO2Waitfor300mVCheckBox
         '
-        Me.CheckBox10.Location = New System.Drawing.Point(321, 270)
-        Me.CheckBox10.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox10.Name = "CheckBox10"
-        Me.CheckBox10.Size = New System.Drawing.Size(156, 44)
-        Me.CheckBox10.TabIndex = 27
-        Me.CheckBox10.Text = "LDO2: Wait for Output < 300mV"
-        Me.CheckBox10.UseVisualStyleBackColor = True
+        Me.LDO2Waitfor300mVCheckBox.Location = New System.Drawing.Point(321, 270)
+        Me.LDO2Waitfor300mVCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LDO2Waitfor300mVCheckBox.Name = "LDO2Waitfor300mVCheckBox"
+        Me.LDO2Waitfor300mVCheckBox.Size = New System.Drawing.Size(156, 44)
+        Me.LDO2Waitfor300mVCheckBox.TabIndex = 27
+        Me.LDO2Waitfor300mVCheckBox.Text = "LDO2: Wait for Output < 300mV"
+        Me.LDO2Waitfor300mVCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox11
+        'LDO3Waitfor300mVCheckBox
         '
-        Me.CheckBox11.Location = New System.Drawing.Point(321, 319)
-        Me.CheckBox11.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox11.Name = "CheckBox11"
-        Me.CheckBox11.Size = New System.Drawing.Size(156, 44)
-        Me.CheckBox11.TabIndex = 28
-        Me.CheckBox11.Text = "LDO3: Wait for Output < 300mV"
-        Me.CheckBox11.UseVisualStyleBackColor = True
+        Me.LDO3Waitfor300mVCheckBox.Location = New System.Drawing.Point(321, 319)
+        Me.LDO3Waitfor300mVCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LDO3Waitfor300mVCheckBox.Name = "LDO3Waitfor300mVCheckBox"
+        Me.LDO3Waitfor300mVCheckBox.Size = New System.Drawing.Size(156, 44)
+        Me.LDO3Waitfor300mVCheckBox.TabIndex = 28
+        Me.LDO3Waitfor300mVCheckBox.Text = "LDO3: Wait for Output < 300mV"
+        Me.LDO3Waitfor300mVCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox12
+        'LDO4Waitfor300mVCheckBox
         '
-        Me.CheckBox12.Location = New System.Drawing.Point(321, 369)
-        Me.CheckBox12.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox12.Name = "CheckBox12"
-        Me.CheckBox12.Size = New System.Drawing.Size(156, 44)
-        Me.CheckBox12.TabIndex = 29
-        Me.CheckBox12.Text = "LDO4: Wait for Output < 300mV"
-        Me.CheckBox12.UseVisualStyleBackColor = True
+        Me.LDO4Waitfor300mVCheckBox.Location = New System.Drawing.Point(321, 369)
+        Me.LDO4Waitfor300mVCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LDO4Waitfor300mVCheckBox.Name = "LDO4Waitfor300mVCheckBox"
+        Me.LDO4Waitfor300mVCheckBox.Size = New System.Drawing.Size(156, 44)
+        Me.LDO4Waitfor300mVCheckBox.TabIndex = 29
+        Me.LDO4Waitfor300mVCheckBox.Text = "LDO4: Wait for Output < 300mV"
+        Me.LDO4Waitfor300mVCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox2
+        'B2PGOODslewCheckBox
         '
-        Me.CheckBox2.Location = New System.Drawing.Point(161, 124)
-        Me.CheckBox2.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Size = New System.Drawing.Size(133, 57)
-        Me.CheckBox2.TabIndex = 30
-        Me.CheckBox2.Text = "Buck 2: PGOOD not forced low while slewing"
-        Me.CheckBox2.UseVisualStyleBackColor = True
+        Me.B2PGOODslewCheckBox.Location = New System.Drawing.Point(161, 124)
+        Me.B2PGOODslewCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.B2PGOODslewCheckBox.Name = "B2PGOODslewCheckBox"
+        Me.B2PGOODslewCheckBox.Size = New System.Drawing.Size(133, 57)
+        Me.B2PGOODslewCheckBox.TabIndex = 30
+        Me.B2PGOODslewCheckBox.Text = "Buck 2: PGOOD not forced low while slewing"
+        Me.B2PGOODslewCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox3
+        'B3PGOODslewCheckBox
         '
-        Me.CheckBox3.Location = New System.Drawing.Point(161, 186)
-        Me.CheckBox3.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox3.Name = "CheckBox3"
-        Me.CheckBox3.Size = New System.Drawing.Size(133, 57)
-        Me.CheckBox3.TabIndex = 31
-        Me.CheckBox3.Text = "Buck 3: PGOOD not forced low while slewing"
-        Me.CheckBox3.UseVisualStyleBackColor = True
+        Me.B3PGOODslewCheckBox.Location = New System.Drawing.Point(161, 186)
+        Me.B3PGOODslewCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.B3PGOODslewCheckBox.Name = "B3PGOODslewCheckBox"
+        Me.B3PGOODslewCheckBox.Size = New System.Drawing.Size(133, 57)
+        Me.B3PGOODslewCheckBox.TabIndex = 31
+        Me.B3PGOODslewCheckBox.Text = "Buck 3: PGOOD not forced low while slewing"
+        Me.B3PGOODslewCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox4
+        'LDO2PGOODslewCheckBox
         '
-        Me.CheckBox4.Location = New System.Drawing.Point(161, 257)
-        Me.CheckBox4.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox4.Name = "CheckBox4"
-        Me.CheckBox4.Size = New System.Drawing.Size(133, 57)
-        Me.CheckBox4.TabIndex = 32
-        Me.CheckBox4.Text = "LDO2: PGOOD not forced low while slewing"
-        Me.CheckBox4.UseVisualStyleBackColor = True
+        Me.LDO2PGOODslewCheckBox.Location = New System.Drawing.Point(161, 257)
+        Me.LDO2PGOODslewCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LDO2PGOODslewCheckBox.Name = "LDO2PGOODslewCheckBox"
+        Me.LDO2PGOODslewCheckBox.Size = New System.Drawing.Size(133, 57)
+        Me.LDO2PGOODslewCheckBox.TabIndex = 32
+        Me.LDO2PGOODslewCheckBox.Text = "LDO2: PGOOD not forced low while slewing"
+        Me.LDO2PGOODslewCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox13
+        'LDO2KeepAliveCheckBox
         '
-        Me.CheckBox13.Location = New System.Drawing.Point(493, 258)
-        Me.CheckBox13.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox13.Name = "CheckBox13"
-        Me.CheckBox13.Size = New System.Drawing.Size(133, 57)
-        Me.CheckBox13.TabIndex = 37
-        Me.CheckBox13.Text = "LDO2: Ignore PWR_ON and Keep Alive"
-        Me.CheckBox13.UseVisualStyleBackColor = True
+        Me.LDO2KeepAliveCheckBox.Location = New System.Drawing.Point(493, 258)
+        Me.LDO2KeepAliveCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.LDO2KeepAliveCheckBox.Name = "LDO2KeepAliveCheckBox"
+        Me.LDO2KeepAliveCheckBox.Size = New System.Drawing.Size(133, 57)
+        Me.LDO2KeepAliveCheckBox.TabIndex = 37
+        Me.LDO2KeepAliveCheckBox.Text = "LDO2: Ignore PWR_ON and Keep Alive"
+        Me.LDO2KeepAliveCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox14
+        'B3KeepAliveCheckBox
         '
-        Me.CheckBox14.Location = New System.Drawing.Point(493, 188)
-        Me.CheckBox14.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox14.Name = "CheckBox14"
-        Me.CheckBox14.Size = New System.Drawing.Size(133, 57)
-        Me.CheckBox14.TabIndex = 36
-        Me.CheckBox14.Text = "Buck 3: Ignore PWR_ON and Keep Alive"
-        Me.CheckBox14.UseVisualStyleBackColor = True
+        Me.B3KeepAliveCheckBox.Location = New System.Drawing.Point(493, 188)
+        Me.B3KeepAliveCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.B3KeepAliveCheckBox.Name = "B3KeepAliveCheckBox"
+        Me.B3KeepAliveCheckBox.Size = New System.Drawing.Size(133, 57)
+        Me.B3KeepAliveCheckBox.TabIndex = 36
+        Me.B3KeepAliveCheckBox.Text = "Buck 3: Ignore PWR_ON and Keep Alive"
+        Me.B3KeepAliveCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox15
+        'B2KeepAliveCheckBox
         '
-        Me.CheckBox15.Location = New System.Drawing.Point(493, 126)
-        Me.CheckBox15.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox15.Name = "CheckBox15"
-        Me.CheckBox15.Size = New System.Drawing.Size(133, 57)
-        Me.CheckBox15.TabIndex = 35
-        Me.CheckBox15.Text = "Buck 2: Ignore PWR_ON and Keep Alive"
-        Me.CheckBox15.UseVisualStyleBackColor = True
+        Me.B2KeepAliveCheckBox.Location = New System.Drawing.Point(493, 126)
+        Me.B2KeepAliveCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.B2KeepAliveCheckBox.Name = "B2KeepAliveCheckBox"
+        Me.B2KeepAliveCheckBox.Size = New System.Drawing.Size(133, 57)
+        Me.B2KeepAliveCheckBox.TabIndex = 35
+        Me.B2KeepAliveCheckBox.Text = "Buck 2: Ignore PWR_ON and Keep Alive"
+        Me.B2KeepAliveCheckBox.UseVisualStyleBackColor = True
         '
         'Label5
         '
@@ -274,43 +274,43 @@ Partial Class AdvancedSettingsForm
         Me.Label5.Text = "Keep Alive"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'CheckBox16
+        'B1KeepAliveCheckBox
         '
-        Me.CheckBox16.Location = New System.Drawing.Point(493, 64)
-        Me.CheckBox16.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.CheckBox16.Name = "CheckBox16"
-        Me.CheckBox16.Size = New System.Drawing.Size(133, 57)
-        Me.CheckBox16.TabIndex = 33
-        Me.CheckBox16.Text = "Buck 1: Ignore PWR_ON and Keep Alive"
-        Me.CheckBox16.UseVisualStyleBackColor = True
+        Me.B1KeepAliveCheckBox.Location = New System.Drawing.Point(493, 64)
+        Me.B1KeepAliveCheckBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.B1KeepAliveCheckBox.Name = "B1KeepAliveCheckBox"
+        Me.B1KeepAliveCheckBox.Size = New System.Drawing.Size(133, 57)
+        Me.B1KeepAliveCheckBox.TabIndex = 33
+        Me.B1KeepAliveCheckBox.Text = "Buck 1: Ignore PWR_ON and Keep Alive"
+        Me.B1KeepAliveCheckBox.UseVisualStyleBackColor = True
         '
         'AdvancedSettingsForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(640, 427)
-        Me.Controls.Add(Me.CheckBox13)
-        Me.Controls.Add(Me.CheckBox14)
-        Me.Controls.Add(Me.CheckBox15)
+        Me.Controls.Add(Me.LDO2KeepAliveCheckBox)
+        Me.Controls.Add(Me.B3KeepAliveCheckBox)
+        Me.Controls.Add(Me.B2KeepAliveCheckBox)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.CheckBox16)
-        Me.Controls.Add(Me.CheckBox4)
-        Me.Controls.Add(Me.CheckBox3)
-        Me.Controls.Add(Me.CheckBox2)
-        Me.Controls.Add(Me.CheckBox12)
-        Me.Controls.Add(Me.CheckBox11)
-        Me.Controls.Add(Me.CheckBox10)
-        Me.Controls.Add(Me.CheckBox9)
-        Me.Controls.Add(Me.CheckBox8)
-        Me.Controls.Add(Me.CheckBox7)
-        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.B1KeepAliveCheckBox)
+        Me.Controls.Add(Me.LDO2PGOODslewCheckBox)
+        Me.Controls.Add(Me.B3PGOODslewCheckBox)
+        Me.Controls.Add(Me.B2PGOODslewCheckBox)
+        Me.Controls.Add(Me.LDO4Waitfor300mVCheckBox)
+        Me.Controls.Add(Me.LDO3Waitfor300mVCheckBox)
+        Me.Controls.Add(Me.LDO2Waitfor300mVCheckBox)
+        Me.Controls.Add(Me.BBWaitfor300mVCheckBox)
+        Me.Controls.Add(Me.B3Waitfor300mVCheckBox)
+        Me.Controls.Add(Me.B2Waitfor300mVCheckBox)
+        Me.Controls.Add(Me.dvdtComboBox)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.CheckBox6)
-        Me.Controls.Add(Me.CheckBox5)
-        Me.Controls.Add(Me.CheckBox1)
+        Me.Controls.Add(Me.B1Waitfor300mVCheckBox)
+        Me.Controls.Add(Me.PGOODTimeoutCheckBox)
+        Me.Controls.Add(Me.B1PGOODslewCheckBox)
         Me.Controls.Add(Me.cmdOK)
         Me.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.Name = "AdvancedSettingsForm"
@@ -320,26 +320,26 @@ Partial Class AdvancedSettingsForm
 
     End Sub
     Public WithEvents cmdOK As System.Windows.Forms.Button
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents B1PGOODslewCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PGOODTimeoutCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents B1Waitfor300mVCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents dvdtComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents B2Waitfor300mVCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents B3Waitfor300mVCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents BBWaitfor300mVCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LDO2Waitfor300mVCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LDO3Waitfor300mVCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LDO4Waitfor300mVCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents B2PGOODslewCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents B3PGOODslewCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LDO2PGOODslewCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LDO2KeepAliveCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents B3KeepAliveCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents B2KeepAliveCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents B1KeepAliveCheckBox As System.Windows.Forms.CheckBox
 End Class

@@ -20,9 +20,6 @@ Public Class AdvancedSettingsForm
     Const PGOODslewONmask As Byte = &HDF
     Const PGOODslewOFFmask As Byte = &H20
 
-    ''' <summary>
-    ''' Used by CheckBox5 on SCR2 bit 7, the same bit Shown reads back into CheckBox5.
-    ''' </summary>
     Const KeepAliveONmask As Byte = &H80
     Const KeepAliveOFFmask As Byte = &H7F
 
@@ -31,7 +28,7 @@ Public Class AdvancedSettingsForm
 
     ''' <summary>
     ''' SCR2 bits 0 to 6 belong to Buck 1, Buck 2, Buck 3, BuckBoost, LDO2, LDO3 and LDO4 in that
-    ''' order, driven by CheckBox6 to CheckBox12.
+    ''' order, driven by B1Waitfor300mVCheckBox to LDO4Waitfor300mVCheckBox.
     ''' </summary>
     Const B1Dontwaitfor300mVmask As Byte = &H1
     Const B1Waitfor300mVmask As Byte = &HFE
@@ -63,131 +60,131 @@ Public Class AdvancedSettingsForm
         'Set GUI to show current settings
         'BB dv/dt is a combined register shared with Buck Boost.
         'Their 2bits are grouped together into a single byte
-        Dim valuetemp As Byte
+        Dim dvdtcode As Byte
         ' Keeps only bits 7-6, e.g. &HA5 And &HC0 = &H80, which selects index 2 (4ns).
         ' Convert.ToByte throws if the box text is not a hex number up to FF.
-        valuetemp = Convert.ToByte(D35892.B1DTV1writeBox.Text, 16) And &HC0
+        dvdtcode = Convert.ToByte(D35892.B1DTV1writeBox.Text, 16) And &HC0
 
-        'set combobox1 (Buck Boost) to current setting
-        If valuetemp = &HC0 Then
+        'set dvdtComboBox (Buck Boost) to current setting
+        If dvdtcode = dvdt8nsmask Then
             ' Setting SelectedIndex here raises ComboBox1_SelectedIndexChanged, which writes
             ' B1DTV1 back with the same bits 7-6 and bits 5-0 untouched. The text may change only
-            ' in form (uppercase, two digits), so the CheckBox1 read below still sees the same bit
+            ' in form (uppercase, two digits), so the B1PGOODslewCheckBox read below still sees the same bit
             ' 5.
-            ComboBox1.SelectedIndex = 3
-        ElseIf valuetemp = &H80 Then
-            ComboBox1.SelectedIndex = 2
-        ElseIf valuetemp = &H40 Then
-            ComboBox1.SelectedIndex = 1
+            dvdtComboBox.SelectedIndex = 3
+        ElseIf dvdtcode = dvdt4nsmask Then
+            dvdtComboBox.SelectedIndex = 2
+        ElseIf dvdtcode = dvdt2nsmask Then
+            dvdtComboBox.SelectedIndex = 1
         Else
             ' Bits 7-6 equal to 00 land here, which is the same code dvdt1nsmask produces for 1ns.
-            ComboBox1.SelectedIndex = 0 'Defaults to 1ns if 00 is returned 
+            dvdtComboBox.SelectedIndex = 0 'Defaults to 1ns if 00 is returned 
             '(although should never be, don't think 00 will actually write)
         End If
 
             
 
-        'Keep Alive
-        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And &H80) <> 0 Then
+        'PGOOD Timeout Hard Shutdown
+        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And PGOODResetOFFmask) <> 0 Then
             ' Setting Checked from code raises CheckedChanged, not Click, so none of these
             ' assignments runs the Click handlers or writes a register.
-            CheckBox5.Checked = True
-        Else : CheckBox5.Checked = False
+            PGOODTimeoutCheckBox.Checked = True
+        Else : PGOODTimeoutCheckBox.Checked = False
         End If
 
         'BUCK1: PGOOD not forced 
-        If (Convert.ToByte(D35892.B1DTV1writeBox.Text, 16) And &H20) <> 0 Then
-            CheckBox1.Checked = True
-        Else : CheckBox1.Checked = False
+        If (Convert.ToByte(D35892.B1DTV1writeBox.Text, 16) And PGOODslewOFFmask) <> 0 Then
+            B1PGOODslewCheckBox.Checked = True
+        Else : B1PGOODslewCheckBox.Checked = False
         End If
 
         'BUCK2: PGOOD not forced 
-        If (Convert.ToByte(D35892.B2DTV1writeBox.Text, 16) And &H20) <> 0 Then
-            CheckBox2.Checked = True
-        Else : CheckBox2.Checked = False
+        If (Convert.ToByte(D35892.B2DTV1writeBox.Text, 16) And PGOODslewOFFmask) <> 0 Then
+            B2PGOODslewCheckBox.Checked = True
+        Else : B2PGOODslewCheckBox.Checked = False
         End If
 
         'BUCK3: PGOOD not forced 
-        If (Convert.ToByte(D35892.B3DTV1writeBox.Text, 16) And &H20) <> 0 Then
-            CheckBox3.Checked = True
-        Else : CheckBox3.Checked = False
+        If (Convert.ToByte(D35892.B3DTV1writeBox.Text, 16) And PGOODslewOFFmask) <> 0 Then
+            B3PGOODslewCheckBox.Checked = True
+        Else : B3PGOODslewCheckBox.Checked = False
         End If
 
         'LDO2: PGOOD not forced
-        If (Convert.ToByte(D35892.L2DTV1writeBox.Text, 16) And &H20) <> 0 Then
-            CheckBox4.Checked = True
-        Else : CheckBox4.Checked = False
+        If (Convert.ToByte(D35892.L2DTV1writeBox.Text, 16) And PGOODslewOFFmask) <> 0 Then
+            LDO2PGOODslewCheckBox.Checked = True
+        Else : LDO2PGOODslewCheckBox.Checked = False
         End If
 
         'check register box 5 (SCR2) bit  B1 waits for <300mV
-        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And &H1) <> 0 Then
-            ' CheckBox6 to CheckBox12 each mirror one SCR2 bit, &H1 up to &H40, matching the
+        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And B1Dontwaitfor300mVmask) <> 0 Then
+            ' B1Waitfor300mVCheckBox to LDO4Waitfor300mVCheckBox each mirror one SCR2 bit, &H1 up to &H40, matching the
             ' Dontwait masks above.
-            CheckBox6.Checked = True
-        Else : CheckBox6.Checked = False
+            B1Waitfor300mVCheckBox.Checked = True
+        Else : B1Waitfor300mVCheckBox.Checked = False
         End If
 
         'check register box 5 (SCR2) bit  B2 waits for <300mV
-        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And &H2) <> 0 Then
-            CheckBox7.Checked = True
-        Else : CheckBox7.Checked = False
+        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And B2Dontwaitfor300mVmask) <> 0 Then
+            B2Waitfor300mVCheckBox.Checked = True
+        Else : B2Waitfor300mVCheckBox.Checked = False
         End If
 
         'check register box 5 (SCR2) bit  B3 waits for <300mV
-        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And &H4) <> 0 Then
-            CheckBox8.Checked = True
-        Else : CheckBox8.Checked = False
+        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And B3Dontwaitfor300mVmask) <> 0 Then
+            B3Waitfor300mVCheckBox.Checked = True
+        Else : B3Waitfor300mVCheckBox.Checked = False
         End If
 
         'check register box 5 (SCR2) bit  BB waits for <300mV
-        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And &H8) <> 0 Then
-            CheckBox9.Checked = True
-        Else : CheckBox9.Checked = False
+        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And BBDontwaitfor300mVMask) <> 0 Then
+            BBWaitfor300mVCheckBox.Checked = True
+        Else : BBWaitfor300mVCheckBox.Checked = False
         End If
 
         'check register box 5 (SCR2) bit  L2 waits for <300mV
-        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And &H10) <> 0 Then
-            CheckBox10.Checked = True
-        Else : CheckBox10.Checked = False
+        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And LDO2Dontwaitfor300mVMask) <> 0 Then
+            LDO2Waitfor300mVCheckBox.Checked = True
+        Else : LDO2Waitfor300mVCheckBox.Checked = False
         End If
 
 
         'check register box 5 (SCR2) bit  L3 waits for <300mV
-        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And &H20) <> 0 Then
-            CheckBox11.Checked = True
-        Else : CheckBox11.Checked = False
+        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And LDO3dontwaitfor300mVMask) <> 0 Then
+            LDO3Waitfor300mVCheckBox.Checked = True
+        Else : LDO3Waitfor300mVCheckBox.Checked = False
         End If
 
         'check register box 5 (SCR2) bit  L4 waits for <300mV
-        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And &H40) <> 0 Then
-            CheckBox12.Checked = True
-        Else : CheckBox12.Checked = False
+        If (Convert.ToByte(D35892.SCR2writeBox.Text, 16) And LDO4Dontwaitfor300mVMask) <> 0 Then
+            LDO4Waitfor300mVCheckBox.Checked = True
+        Else : LDO4Waitfor300mVCheckBox.Checked = False
         End If
 
         'check register box 7 bit (L2DTV1) LDO2: Ignore PWR_ON and Keep Alive bit
-        If (Convert.ToByte(D35892.L2DTV1writeBox.Text, 16) And &H80) <> 0 Then
-            ' L2DTV1 is shared: bit 7 belongs to CheckBox13 and bit 5 to CheckBox4. Their handlers
+        If (Convert.ToByte(D35892.L2DTV1writeBox.Text, 16) And KeepAliveONmask) <> 0 Then
+            ' L2DTV1 is shared: bit 7 belongs to LDO2KeepAliveCheckBox and bit 5 to LDO2PGOODslewCheckBox. Their handlers
             ' touch only their own bit, so either may be clicked first.
-            CheckBox13.Checked = True
-        Else : CheckBox13.Checked = False
+            LDO2KeepAliveCheckBox.Checked = True
+        Else : LDO2KeepAliveCheckBox.Checked = False
         End If
 
         'check register box 9  (B3DTV2) , Bit 7: Buck 3: Ignore PWR_ON and Keep Alive
-        If (Convert.ToByte(D35892.B3DTV2writeBox.Text, 16) And &H80) <> 0 Then
-            CheckBox14.Checked = True
-        Else : CheckBox14.Checked = False
+        If (Convert.ToByte(D35892.B3DTV2writeBox.Text, 16) And KeepAliveONmask) <> 0 Then
+            B3KeepAliveCheckBox.Checked = True
+        Else : B3KeepAliveCheckBox.Checked = False
         End If
 
         'check register box 10 (B2DTV2) , Bit 7: Buck 2: Ignore PWR_ON and Keep Alive
-        If (Convert.ToByte(D35892.B2DTV2writeBox.Text, 16) And &H80) <> 0 Then
-            CheckBox15.Checked = True
-        Else : CheckBox15.Checked = False
+        If (Convert.ToByte(D35892.B2DTV2writeBox.Text, 16) And KeepAliveONmask) <> 0 Then
+            B2KeepAliveCheckBox.Checked = True
+        Else : B2KeepAliveCheckBox.Checked = False
         End If
 
         'check register box 11  (B1DTV2) , Bit 7: Buck 1: Ignore PWR_ON and Keep Alive
-        If (Convert.ToByte(D35892.B1DTV2writeBox.Text, 16) And &H80) <> 0 Then
-            CheckBox16.Checked = True
-        Else : CheckBox16.Checked = False
+        If (Convert.ToByte(D35892.B1DTV2writeBox.Text, 16) And KeepAliveONmask) <> 0 Then
+            B1KeepAliveCheckBox.Checked = True
+        Else : B1KeepAliveCheckBox.Checked = False
         End If
 
     End Sub
@@ -204,15 +201,15 @@ Public Class AdvancedSettingsForm
     ''' Rewrites bits 7-6 of B1DTV1 from the list index and keeps bits 5-0. The 8ns branch needs no
     ''' clearing, because ORing &amp;HC0 sets both bits whatever they held.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub dvdtComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dvdtComboBox.SelectedIndexChanged
         Dim value As Byte
-        If ComboBox1.SelectedIndex = 0 Then
+        If dvdtComboBox.SelectedIndex = 0 Then
             
             'Set 1ns setting while leaving other unchanged
             value = Convert.ToByte(D35892.B1DTV1writeBox.Text, 16) And dvdt1nsmask
             
 
-        ElseIf ComboBox1.SelectedIndex = 1 Then
+        ElseIf dvdtComboBox.SelectedIndex = 1 Then
            
             'Set 2ns setting while leaving other unchanged
             value = Convert.ToByte(D35892.B1DTV1writeBox.Text, 16) And dvdt1nsmask
@@ -221,7 +218,7 @@ Public Class AdvancedSettingsForm
             
 
 
-        ElseIf ComboBox1.SelectedIndex = 2 Then
+        ElseIf dvdtComboBox.SelectedIndex = 2 Then
 
             'Set 4ns setting while leaving other unchanged
             value = Convert.ToByte(D35892.B1DTV1writeBox.Text, 16) And dvdt1nsmask
@@ -247,14 +244,14 @@ Public Class AdvancedSettingsForm
     ''' When Click fires, Checked already holds the new state after the user's toggle, so a checked
     ''' box sets the bit and an unchecked one clears it.
     ''' </summary>
-    Private Sub CheckBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.Click
+    Private Sub PGOODTimeoutCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PGOODTimeoutCheckBox.Click
         Dim value As Byte
 
-        If CheckBox5.Checked Then
+        If PGOODTimeoutCheckBox.Checked Then
 
-            value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) Or KeepAliveONmask
+            value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) Or PGOODResetOFFmask
         Else
-            value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) And KeepAliveOFFmask
+            value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) And PGOODResetONmask
 
         End If
         If value < 16 Then
@@ -264,12 +261,12 @@ Public Class AdvancedSettingsForm
 
     End Sub
 
-    Private Sub CheckBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.Click
+    Private Sub B1PGOODslewCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B1PGOODslewCheckBox.Click
         Dim value As Byte
 
         ' PGOOD not forced low while slewing sets bit 5 through PGOODslewOFFmask. Unchecking
         ' clears it through PGOODslewONmask.
-        If CheckBox1.Checked Then
+        If B1PGOODslewCheckBox.Checked Then
 
             value = Convert.ToByte(D35892.B1DTV1writeBox.Text, 16) Or PGOODslewOFFmask
         Else
@@ -282,10 +279,10 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.Click
+    Private Sub B2PGOODslewCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B2PGOODslewCheckBox.Click
         Dim value As Byte
 
-        If CheckBox2.Checked Then
+        If B2PGOODslewCheckBox.Checked Then
 
             value = Convert.ToByte(D35892.B2DTV1writeBox.Text, 16) Or PGOODslewOFFmask
         Else
@@ -298,10 +295,10 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.Click
+    Private Sub B3PGOODslewCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B3PGOODslewCheckBox.Click
         Dim value As Byte
 
-        If CheckBox3.Checked Then
+        If B3PGOODslewCheckBox.Checked Then
 
             value = Convert.ToByte(D35892.B3DTV1writeBox.Text, 16) Or PGOODslewOFFmask
         Else
@@ -314,10 +311,10 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.Click
+    Private Sub LDO2PGOODslewCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LDO2PGOODslewCheckBox.Click
         Dim value As Byte
 
-        If CheckBox4.Checked Then
+        If LDO2PGOODslewCheckBox.Checked Then
 
             value = Convert.ToByte(D35892.L2DTV1writeBox.Text, 16) Or PGOODslewOFFmask
         Else
@@ -330,10 +327,10 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.Click
+    Private Sub B1Waitfor300mVCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B1Waitfor300mVCheckBox.Click
         Dim value As Byte
 
-        If CheckBox6.Checked Then
+        If B1Waitfor300mVCheckBox.Checked Then
 
             value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) Or B1Dontwaitfor300mVmask
         Else
@@ -346,10 +343,10 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox7.Click
+    Private Sub B2Waitfor300mVCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B2Waitfor300mVCheckBox.Click
         Dim value As Byte
 
-        If CheckBox7.Checked Then
+        If B2Waitfor300mVCheckBox.Checked Then
 
             value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) Or B2Dontwaitfor300mVmask
         Else
@@ -362,10 +359,10 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.Click
+    Private Sub B3Waitfor300mVCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B3Waitfor300mVCheckBox.Click
         Dim value As Byte
 
-        If CheckBox8.Checked Then
+        If B3Waitfor300mVCheckBox.Checked Then
 
             value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) Or B3Dontwaitfor300mVmask
         Else
@@ -378,10 +375,10 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox9.Click
+    Private Sub BBWaitfor300mVCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BBWaitfor300mVCheckBox.Click
         Dim value As Byte
 
-        If CheckBox9.Checked Then
+        If BBWaitfor300mVCheckBox.Checked Then
 
             value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) Or BBDontwaitfor300mVMask
         Else
@@ -394,10 +391,10 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.Click
+    Private Sub LDO2Waitfor300mVCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LDO2Waitfor300mVCheckBox.Click
         Dim value As Byte
 
-        If CheckBox10.Checked Then
+        If LDO2Waitfor300mVCheckBox.Checked Then
 
             value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) Or LDO2Dontwaitfor300mVMask
         Else
@@ -410,10 +407,10 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox11.Click
+    Private Sub LDO3Waitfor300mVCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LDO3Waitfor300mVCheckBox.Click
         Dim value As Byte
 
-        If CheckBox11.Checked Then
+        If LDO3Waitfor300mVCheckBox.Checked Then
             value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) Or LDO3dontwaitfor300mVMask
         Else
             value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) And LDO3Waitfor300mVmask
@@ -425,10 +422,10 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.Click
+    Private Sub LDO4Waitfor300mVCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LDO4Waitfor300mVCheckBox.Click
         Dim value As Byte
 
-        If CheckBox12.Checked Then
+        If LDO4Waitfor300mVCheckBox.Checked Then
 
             value = Convert.ToByte(D35892.SCR2writeBox.Text, 16) Or LDO4Dontwaitfor300mVMask
         Else
@@ -441,16 +438,14 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox13.Click
+    Private Sub LDO2KeepAliveCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LDO2KeepAliveCheckBox.Click
         Dim value As Byte
 
-        If CheckBox13.Checked Then
+        If LDO2KeepAliveCheckBox.Checked Then
 
-            ' 128 and 127 are &H80 and &H7F: set or clear bit 7 only, as in CheckBox14 to
-            ' CheckBox16.
-            value = Convert.ToByte(D35892.L2DTV1writeBox.Text, 16) Or 128
+            value = Convert.ToByte(D35892.L2DTV1writeBox.Text, 16) Or KeepAliveONmask
         Else
-            value = Convert.ToByte(D35892.L2DTV1writeBox.Text, 16) And 127
+            value = Convert.ToByte(D35892.L2DTV1writeBox.Text, 16) And KeepAliveOFFmask
 
         End If
         If value < 16 Then
@@ -459,14 +454,14 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox14.Click
+    Private Sub B3KeepAliveCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B3KeepAliveCheckBox.Click
         Dim value As Byte
 
-        If CheckBox14.Checked Then
+        If B3KeepAliveCheckBox.Checked Then
 
-            value = Convert.ToByte(D35892.B3DTV2writeBox.Text, 16) Or 128
+            value = Convert.ToByte(D35892.B3DTV2writeBox.Text, 16) Or KeepAliveONmask
         Else
-            value = Convert.ToByte(D35892.B3DTV2writeBox.Text, 16) And 127
+            value = Convert.ToByte(D35892.B3DTV2writeBox.Text, 16) And KeepAliveOFFmask
 
         End If
         If value < 16 Then
@@ -475,14 +470,14 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox15.Click
+    Private Sub B2KeepAliveCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B2KeepAliveCheckBox.Click
         Dim value As Byte
 
-        If CheckBox15.Checked Then
+        If B2KeepAliveCheckBox.Checked Then
 
-            value = Convert.ToByte(D35892.B2DTV2writeBox.Text, 16) Or 128
+            value = Convert.ToByte(D35892.B2DTV2writeBox.Text, 16) Or KeepAliveONmask
         Else
-            value = Convert.ToByte(D35892.B2DTV2writeBox.Text, 16) And 127
+            value = Convert.ToByte(D35892.B2DTV2writeBox.Text, 16) And KeepAliveOFFmask
 
         End If
         If value < 16 Then
@@ -491,14 +486,14 @@ Public Class AdvancedSettingsForm
         End If
     End Sub
 
-    Private Sub CheckBox16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox16.Click
+    Private Sub B1KeepAliveCheckBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B1KeepAliveCheckBox.Click
         Dim value As Byte
 
-        If CheckBox16.Checked Then
+        If B1KeepAliveCheckBox.Checked Then
 
-            value = Convert.ToByte(D35892.B1DTV2writeBox.Text, 16) Or 128
+            value = Convert.ToByte(D35892.B1DTV2writeBox.Text, 16) Or KeepAliveONmask
         Else
-            value = Convert.ToByte(D35892.B1DTV2writeBox.Text, 16) And 127
+            value = Convert.ToByte(D35892.B1DTV2writeBox.Text, 16) And KeepAliveOFFmask
 
         End If
         If value < 16 Then

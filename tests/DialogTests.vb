@@ -146,11 +146,11 @@ Public Class DialogTests
     <Test> Public Sub AdvancedSettingsChangeTheirBitsInTheWriteBoxes()
         OnForm("AdvancedSettingsForm", Sub(f)
                                            Dim a = DirectCast(f, AdvancedSettingsForm)
-                                           a.ComboBox1.SelectedIndex = 2
-                                           Click(a.CheckBox1)
-                                           Click(a.CheckBox5)
-                                           Click(a.CheckBox6)
-                                           Click(a.CheckBox16)
+                                           a.dvdtComboBox.SelectedIndex = 2
+                                           Click(a.B1PGOODslewCheckBox)
+                                           Click(a.PGOODTimeoutCheckBox)
+                                           Click(a.B1Waitfor300mVCheckBox)
+                                           Click(a.B1KeepAliveCheckBox)
                                            Click(a.cmdOK)
                                        End Sub)
         Run(Sub() Click(Main.CommandAdvanced))
