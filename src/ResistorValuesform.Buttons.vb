@@ -21,20 +21,20 @@ Partial Public Class ResistorValuesform
         RloLDO1val.Text = RloLDO1
         RupLDO2val.Text = RupLDO2
         RloLDO2val.Text = RloLDO2
-        ' The tolerance boxes are restored from the trnc fields, which are kept apart from the
+        ' The tolerance boxes are restored from the tolerance fields, which are kept apart from the
         ' resistor values.
-        RupB1tol.Text = RupB1trnc
-        RloB1tol.Text = RloB1trnc
-        RupB2tol.Text = RupB2trnc
-        RloB2tol.Text = RloB2trnc
-        RupB3tol.Text = RupB3trnc
-        RloB3tol.Text = RloB3trnc
-        RupBBtol.Text = RupBBtrnc
-        RloBBtol.Text = RloBBtrnc
-        RupLDO1tol.Text = RupLDO1trnc
-        RloLDO1tol.Text = RloLDO1trnc
-        RupLDO2tol.Text = RupLDO2trnc
-        RloLDO2tol.Text = RloLDO2trnc
+        RupB1tol.Text = RupB1tolerance
+        RloB1tol.Text = RloB1tolerance
+        RupB2tol.Text = RupB2tolerance
+        RloB2tol.Text = RloB2tolerance
+        RupB3tol.Text = RupB3tolerance
+        RloB3tol.Text = RloB3tolerance
+        RupBBtol.Text = RupBBtolerance
+        RloBBtol.Text = RloBBtolerance
+        RupLDO1tol.Text = RupLDO1tolerance
+        RloLDO1tol.Text = RloLDO1tolerance
+        RupLDO2tol.Text = RupLDO2tolerance
+        RloLDO2tol.Text = RloLDO2tolerance
         Me.Close()
     End Sub
 
@@ -57,35 +57,35 @@ Partial Public Class ResistorValuesform
         Case 0
             ' Tabs 0 and 5 take literal defaults (604 and 768) instead of named constants. Every
             ' tab restores a tolerance of 1.
-            RupB1val.Text = 604
-            RloB1val.Text = 768
-            RupB1tol.Text = 1
-            RloB1tol.Text = 1
+            RupB1val.Text = RupB1def
+            RloB1val.Text = RloB1def
+            RupB1tol.Text = RupB1deftol
+            RloB1tol.Text = RloB1deftol
         Case 1
             RupB2val.Text = RupB2def
             RloB2val.Text = RloB2def
-            RupB2tol.Text = 1
-            RloB2tol.Text = 1
+            RupB2tol.Text = RupB2deftol
+            RloB2tol.Text = RloB2deftol
         Case 2
             RupB3val.Text = RupB3def
             RloB3val.Text = RloB3def
-            RupB3tol.Text = 1
-            RloB3tol.Text = 1
+            RupB3tol.Text = RupB3deftol
+            RloB3tol.Text = RloB3deftol
         Case 3
             RupBBval.Text = RupBBdef
             RloBBval.Text = RloBBdef
-            RupBBtol.Text = 1
-            RloBBtol.Text = 1
+            RupBBtol.Text = RupBBdeftol
+            RloBBtol.Text = RloBBdeftol
         Case 4
             RupLDO1val.Text = RupLDO1def
             RloLDO1val.Text = RloLDO1def
-            RupLDO1tol.Text = 1
-            RloLDO1tol.Text = 1
+            RupLDO1tol.Text = RupLDO1deftol
+            RloLDO1tol.Text = RloLDO1deftol
         Case 5
-            RupLDO2val.Text = 604
-            RloLDO2val.Text = 768
-            RupLDO2tol.Text = 1
-            RloLDO2tol.Text = 1
+            RupLDO2val.Text = RupLDO2def
+            RloLDO2val.Text = RloLDO2def
+            RupLDO2tol.Text = RupLDO2deftol
+            RloLDO2tol.Text = RloLDO2deftol
         End Select
 
     End Sub
@@ -143,18 +143,18 @@ Partial Public Class ResistorValuesform
         SaveArray.RupLDO2 = RupLDO2
         SaveArray.RloLDO2 = RloLDO2
 
-        SaveArray.RupB1trnc = RupB1trnc
-        SaveArray.RloB1trnc = RloB1trnc
-        SaveArray.RupB2trnc = RupB2trnc
-        SaveArray.RloB2trnc = RloB2trnc
-        SaveArray.RupB3trnc = RupB3trnc
-        SaveArray.RloB3trnc = RloB3trnc
-        SaveArray.RupBBtrnc = RupBBtrnc
-        SaveArray.RloBBtrnc = RloBBtrnc
-        SaveArray.RupLDO1trnc = RupLDO1trnc
-        SaveArray.RloLDO1trnc = RloLDO1trnc
-        SaveArray.RupLDO2trnc = RupLDO2trnc
-        SaveArray.RloLDO2trnc = RloLDO2trnc
+        SaveArray.RupB1trnc = RupB1tolerance
+        SaveArray.RloB1trnc = RloB1tolerance
+        SaveArray.RupB2trnc = RupB2tolerance
+        SaveArray.RloB2trnc = RloB2tolerance
+        SaveArray.RupB3trnc = RupB3tolerance
+        SaveArray.RloB3trnc = RloB3tolerance
+        SaveArray.RupBBtrnc = RupBBtolerance
+        SaveArray.RloBBtrnc = RloBBtolerance
+        SaveArray.RupLDO1trnc = RupLDO1tolerance
+        SaveArray.RloLDO1trnc = RloLDO1tolerance
+        SaveArray.RupLDO2trnc = RupLDO2tolerance
+        SaveArray.RloLDO2trnc = RloLDO2tolerance
 
     End Sub
 

@@ -58,25 +58,20 @@ Partial Public Class ResistorValuesform
     Public RupLDO2 As Single
     Public RloLDO2 As Single
 
-    'The following variables contain truncated versions of RupB1 etc. for reduced precision
-    '(for rounding values to two significant figures).
-    Public RupB1trnc As Single 'Truncated version of RupB1
-    ''' <summary>
-    ''' The trnc fields are separate copies, so writing them never changes the full-precision
-    ''' values. Both must be updated together or they drift apart.
-    ''' </summary>
-    Public RloB1trnc As Single 'Truncated version of RloB1
-    Public RupB2trnc As Single 'Truncated version of RupB2
-    Public RloB2trnc As Single 'Truncated version of RloB2
-    Public RupB3trnc As Single 'Truncated version of RupB3
-    Public RloB3trnc As Single 'Truncated version of RloB3
-    Public RupBBtrnc As Single
-    Public RloBBtrnc As Single
+    'The following variables contain the tolerances of RupB1 etc. in percent.
+    Public RupB1tolerance As Single
+    Public RloB1tolerance As Single
+    Public RupB2tolerance As Single
+    Public RloB2tolerance As Single
+    Public RupB3tolerance As Single
+    Public RloB3tolerance As Single
+    Public RupBBtolerance As Single
+    Public RloBBtolerance As Single
 
-    Public RupLDO1trnc As Single 'Truncated version of RupLDO1
-    Public RloLDO1trnc As Single 'Truncated version of RloLDO1
-    Public RupLDO2trnc As Single
-    Public RloLDO2trnc As Single
+    Public RupLDO1tolerance As Single
+    Public RloLDO1tolerance As Single
+    Public RupLDO2tolerance As Single
+    Public RloLDO2tolerance As Single
 
     ''' <summary>
     ''' The six multipliers also start at 0 until something assigns them.
