@@ -9,12 +9,12 @@ Partial Friend Class Sequencingform
             ' Each regulator owns one bit of CurrentlyOn (Buck 1 = 1, Buck 2 = 2, Buck 3 = 4,
             ' BuckBoost = 8, LDO2 = 16, LDO3 = 32, LDO4 = 64), so several regulators can be on at
             ' once and combine by Or.
-            CurrentlyOn = CurrentlyOn Or CByte(2)
+            CurrentlyOn = CurrentlyOn Or B2On
         Else
             ButtonB2.BackColor = Color.Red
             ButtonB2.Text = "Buck 2 is disabled"
             ' And Not clears only this regulator's bit and leaves every other bit as it was.
-            CurrentlyOn = CurrentlyOn And Not CByte(2)
+            CurrentlyOn = CurrentlyOn And B2Off
         End If
         ' Pads to two hex digits so the byte always fills its field, e.g. CurrentlyOn = 6 gives
         ' "06" and Buck 2 plus LDO3 (2 + 32 = 34) gives "22".
@@ -41,11 +41,11 @@ Partial Friend Class Sequencingform
         If ButtonB3.Checked = True Then
             ButtonB3.BackColor = Color.Green
             ButtonB3.Text = "Buck 3 is enabled"
-            CurrentlyOn = CurrentlyOn Or CByte(4)
+            CurrentlyOn = CurrentlyOn Or B3On
         Else
             ButtonB3.BackColor = Color.Red
             ButtonB3.Text = "Buck 3 is disabled"
-            CurrentlyOn = CurrentlyOn And Not CByte(4)
+            CurrentlyOn = CurrentlyOn And B3Off
         End If
         If CurrentlyOn < 16 Then
             sendstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
@@ -66,11 +66,11 @@ Partial Friend Class Sequencingform
         If ButtonBB.Checked = True Then
             ButtonBB.BackColor = Color.Green
             ButtonBB.Text = "BuckBoost is enabled"
-            CurrentlyOn = CurrentlyOn Or CByte(8)
+            CurrentlyOn = CurrentlyOn Or BBOn
         Else
             ButtonBB.BackColor = Color.Red
             ButtonBB.Text = "BuckBoost is disabled"
-            CurrentlyOn = CurrentlyOn And Not CByte(8)
+            CurrentlyOn = CurrentlyOn And BBOff
         End If
         If CurrentlyOn < 16 Then
             sendstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
@@ -91,11 +91,11 @@ Partial Friend Class Sequencingform
         If ButtonLDO2.Checked = True Then
             ButtonLDO2.BackColor = Color.Green
             ButtonLDO2.Text = "LDO2 is enabled"
-            CurrentlyOn = CurrentlyOn Or CByte(16)
+            CurrentlyOn = CurrentlyOn Or LDO2On
         Else
             ButtonLDO2.BackColor = Color.Red
             ButtonLDO2.Text = "LDO2 is disabled"
-            CurrentlyOn = CurrentlyOn And Not CByte(16)
+            CurrentlyOn = CurrentlyOn And LDO2Off
         End If
         If CurrentlyOn < 16 Then
             sendstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
@@ -116,11 +116,11 @@ Partial Friend Class Sequencingform
         If ButtonLDO3.Checked = True Then
             ButtonLDO3.BackColor = Color.Green
             ButtonLDO3.Text = "LDO3 is enabled"
-            CurrentlyOn = CurrentlyOn Or CByte(32)
+            CurrentlyOn = CurrentlyOn Or LDO3On
         Else
             ButtonLDO3.BackColor = Color.Red
             ButtonLDO3.Text = "LDO3 is disabled"
-            CurrentlyOn = CurrentlyOn And Not CByte(32)
+            CurrentlyOn = CurrentlyOn And LDO3Off
         End If
         If CurrentlyOn < 16 Then
             sendstring = "0" & Convert.ToString(CurrentlyOn, 16).ToUpper
@@ -141,14 +141,14 @@ Partial Friend Class Sequencingform
         If ButtonLDO4.Checked = True Then
             ButtonLDO4.BackColor = Color.Green
             ButtonLDO4.Text = "LDO4 is enabled"
-            CurrentlyOn = CurrentlyOn Or CByte(64)
+            CurrentlyOn = CurrentlyOn Or LDO4On
             ' Keeps the main form's LDO4 button text the opposite of the state just set, so both
             ' forms agree on LDO4.
             D35892.CheckLDO4OnOff.Text = "Turn Off"
         Else
             ButtonLDO4.BackColor = Color.Red
             ButtonLDO4.Text = "LDO4 is disabled"
-            CurrentlyOn = CurrentlyOn And Not CByte(64)
+            CurrentlyOn = CurrentlyOn And LDO4Off
             D35892.CheckLDO4OnOff.Text = "Turn On"
         End If
         If CurrentlyOn < 16 Then
@@ -180,15 +180,15 @@ Partial Friend Class Sequencingform
 
                 ' Bits are only set here, never cleared, so any bit already in CurrentlyOn stays
                 ' set.
-                If ButtonB1.Checked = True Then CurrentlyOn = CurrentlyOn Or CByte(1)
-                If ButtonB2.Checked = True Then CurrentlyOn = CurrentlyOn Or CByte(2)
-                If ButtonB3.Checked = True Then CurrentlyOn = CurrentlyOn Or CByte(4)
-                If ButtonBB.Checked = True Then CurrentlyOn = CurrentlyOn Or CByte(8)
+                If ButtonB1.Checked = True Then CurrentlyOn = CurrentlyOn Or B1On
+                If ButtonB2.Checked = True Then CurrentlyOn = CurrentlyOn Or B2On
+                If ButtonB3.Checked = True Then CurrentlyOn = CurrentlyOn Or B3On
+                If ButtonBB.Checked = True Then CurrentlyOn = CurrentlyOn Or BBOn
 
-                If ButtonB1.Checked = True Then CurrentlyOn = CurrentlyOn Or CByte(1)
-                If ButtonLDO2.Checked = True Then CurrentlyOn = CurrentlyOn Or CByte(16)
-                If ButtonLDO3.Checked = True Then CurrentlyOn = CurrentlyOn Or CByte(32)
-                If ButtonLDO4.Checked = True Then CurrentlyOn = CurrentlyOn Or CByte(64)
+                If ButtonB1.Checked = True Then CurrentlyOn = CurrentlyOn Or B1On
+                If ButtonLDO2.Checked = True Then CurrentlyOn = CurrentlyOn Or LDO2On
+                If ButtonLDO3.Checked = True Then CurrentlyOn = CurrentlyOn Or LDO3On
+                If ButtonLDO4.Checked = True Then CurrentlyOn = CurrentlyOn Or LDO4On
 
                 ' Same two-digit padding as in the single regulator handlers, e.g. 5 gives "05".
                 If CurrentlyOn < 16 Then
@@ -359,10 +359,10 @@ Partial Friend Class Sequencingform
 
     ' Populates the table in the chip
     Private Sub DownloadTableButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownloadTableButton.Click
-        Dim tempInString As Byte = 0
-        Dim tempDelay As Byte = 0
+        Dim inputCode As Byte = 0
+        Dim delayCode As Byte = 0
         Dim MakeCommand As String
-        Dim temp As Byte = 0
+        Dim thresholdCode As Byte = 0
         Dim Result As Integer
         Dim noWake As Boolean = True
         MakeCommand = ""
@@ -404,244 +404,244 @@ Partial Friend Class Sequencingform
                 ' 75 ("4B"). CSng throws on empty or non-numeric text, and Convert.ToByte throws
                 ' for negative values or anything that rounds above 255, so the threshold must
                 ' stay below about 4.08.
-                temp = Convert.ToByte(Math.Round((CSng(B1ThresholdTextBox.Text) / 4.096) * 256, 0))
+                thresholdCode = Convert.ToByte(Math.Round((CSng(B1ThresholdTextBox.Text) / 4.096) * 256, 0))
 
                 ' SelectedIndex is assigned to a Byte, so a combo with no selection (-1) throws
                 ' here; every input and delay combo needs a selection.
-                tempInString = B1InputComboBox.SelectedIndex
-                tempDelay = B1DelayComboBox.SelectedIndex
+                inputCode = B1InputComboBox.SelectedIndex
+                delayCode = B1DelayComboBox.SelectedIndex
                 ' Inputs 0 (VIN) and 7 (Buck-Boost) are read through the divider and take half the
                 ' threshold code; index 7 is sent as Buck-Boost's input code 8.
                 If B1InputComboBox.SelectedIndex = 0 Or B1InputComboBox.SelectedIndex = 7 Then
-                    ' temp / 2 is a Double and Math.Round rounds halves to even, e.g. 75 gives
+                    ' thresholdCode / 2 is a Double and Math.Round rounds halves to even, e.g. 75 gives
                     ' 37.5, which rounds to 38, while 125 gives 62.5, which rounds to 62.
-                    temp = Math.Round(temp / 2)
-                    If B1InputComboBox.SelectedIndex = 7 Then tempInString = 8
+                    thresholdCode = Math.Round(thresholdCode / 2)
+                    If B1InputComboBox.SelectedIndex = 7 Then inputCode = 8
                 ElseIf B1InputComboBox.SelectedIndex = 1 Then
                     ' The WAKE choice is sent as input code 9, not as its list index.
-                    tempInString = 9
+                    inputCode = 9
                 ElseIf B1InputComboBox.SelectedIndex > 4 Then
-                    tempInString = tempInString + 1
+                    inputCode = inputCode + 1
                 End If
 
-                If tempInString < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempInString, 16).ToUpper
+                If inputCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(inputCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempInString, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(inputCode, 16).ToUpper
                 End If
                 ' The delay is the list index itself, padded to two hex digits.
-                If tempDelay < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempDelay, 16).ToUpper
+                If delayCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(delayCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempDelay, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(delayCode, 16).ToUpper
                 End If
-                If temp < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(temp, 16).ToUpper
+                If thresholdCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(thresholdCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(temp, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(thresholdCode, 16).ToUpper
                 End If
 
-                temp = Convert.ToByte(Math.Round((CSng(B2ThresholdTextBox.Text) / 4.096) * 256, 0))
+                thresholdCode = Convert.ToByte(Math.Round((CSng(B2ThresholdTextBox.Text) / 4.096) * 256, 0))
 
-                tempInString = B2InputComboBox.SelectedIndex
-                tempDelay = B2DelayComboBox.SelectedIndex
+                inputCode = B2InputComboBox.SelectedIndex
+                delayCode = B2DelayComboBox.SelectedIndex
                 If B2InputComboBox.SelectedIndex = 0 Or B2InputComboBox.SelectedIndex = 7 Then
-                    temp = Math.Round(temp / 2)
-                    If B2InputComboBox.SelectedIndex = 7 Then tempInString = 8
+                    thresholdCode = Math.Round(thresholdCode / 2)
+                    If B2InputComboBox.SelectedIndex = 7 Then inputCode = 8
                 ElseIf B2InputComboBox.SelectedIndex = 1 Then
-                    tempInString = 9
+                    inputCode = 9
                 ElseIf B2InputComboBox.SelectedIndex > 5 Then
-                    tempInString = tempInString + 1
+                    inputCode = inputCode + 1
                 End If
 
-                If tempInString < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempInString, 16).ToUpper
+                If inputCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(inputCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempInString, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(inputCode, 16).ToUpper
                 End If
-                If tempDelay < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempDelay, 16).ToUpper
+                If delayCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(delayCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempDelay, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(delayCode, 16).ToUpper
                 End If
-                If temp < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(temp, 16).ToUpper
+                If thresholdCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(thresholdCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(temp, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(thresholdCode, 16).ToUpper
                 End If
 
-                temp = Convert.ToByte(Math.Round((CSng(B3ThresholdTextBox.Text) / 4.096) * 256, 0))
+                thresholdCode = Convert.ToByte(Math.Round((CSng(B3ThresholdTextBox.Text) / 4.096) * 256, 0))
 
-                tempInString = B3InputComboBox.SelectedIndex
-                tempDelay = B3DelayComboBox.SelectedIndex
+                inputCode = B3InputComboBox.SelectedIndex
+                delayCode = B3DelayComboBox.SelectedIndex
                 If B3InputComboBox.SelectedIndex = 0 Or B3InputComboBox.SelectedIndex = 7 Then
-                    temp = Math.Round(temp / 2)
-                    If B3InputComboBox.SelectedIndex = 7 Then tempInString = 8
+                    thresholdCode = Math.Round(thresholdCode / 2)
+                    If B3InputComboBox.SelectedIndex = 7 Then inputCode = 8
                 ElseIf B3InputComboBox.SelectedIndex = 1 Then
-                    tempInString = 9
+                    inputCode = 9
                 ElseIf B3InputComboBox.SelectedIndex > 6 Then
-                    tempInString = tempInString + 1
+                    inputCode = inputCode + 1
                 End If
 
-                If tempInString < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempInString, 16).ToUpper
+                If inputCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(inputCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempInString, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(inputCode, 16).ToUpper
                 End If
-                If tempDelay < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempDelay, 16).ToUpper
+                If delayCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(delayCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempDelay, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(delayCode, 16).ToUpper
                 End If
-                If temp < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(temp, 16).ToUpper
+                If thresholdCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(thresholdCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(temp, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(thresholdCode, 16).ToUpper
                 End If
 
-                temp = Convert.ToByte(Math.Round((CSng(BBThresholdTextBox.Text) / 4.096) * 256, 0))
+                thresholdCode = Convert.ToByte(Math.Round((CSng(BBThresholdTextBox.Text) / 4.096) * 256, 0))
 
-                tempInString = BBInputComboBox.SelectedIndex
-                tempDelay = BBDelayComboBox.SelectedIndex
+                inputCode = BBInputComboBox.SelectedIndex
+                delayCode = BBDelayComboBox.SelectedIndex
                 ' BuckBoost halves only for index 0 and has no index shift, so index 7 is sent
                 ' unchanged with the full threshold code.
                 If BBInputComboBox.SelectedIndex = 0 Then
-                    temp = Math.Round(temp / 2)
+                    thresholdCode = Math.Round(thresholdCode / 2)
                 ElseIf BBInputComboBox.SelectedIndex = 1 Then
-                    tempInString = 9
+                    inputCode = 9
                 End If
 
-                If tempInString < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempInString, 16).ToUpper
+                If inputCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(inputCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempInString, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(inputCode, 16).ToUpper
                 End If
-                If tempDelay < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempDelay, 16).ToUpper
+                If delayCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(delayCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempDelay, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(delayCode, 16).ToUpper
                 End If
-                If temp < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(temp, 16).ToUpper
+                If thresholdCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(thresholdCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(temp, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(thresholdCode, 16).ToUpper
                 End If
 
-                temp = Convert.ToByte(Math.Round((CSng(LDO2ThresholdTextBox.Text) / 4.096) * 256, 0))
+                thresholdCode = Convert.ToByte(Math.Round((CSng(LDO2ThresholdTextBox.Text) / 4.096) * 256, 0))
 
-                tempInString = LDO2InputComboBox.SelectedIndex
-                tempDelay = LDO2DelayComboBox.SelectedIndex
+                inputCode = LDO2InputComboBox.SelectedIndex
+                delayCode = LDO2DelayComboBox.SelectedIndex
                 If LDO2InputComboBox.SelectedIndex = 0 Or LDO2InputComboBox.SelectedIndex = 7 Then
-                    temp = Math.Round(temp / 2)
-                    If LDO2InputComboBox.SelectedIndex = 7 Then tempInString = 8
+                    thresholdCode = Math.Round(thresholdCode / 2)
+                    If LDO2InputComboBox.SelectedIndex = 7 Then inputCode = 8
                 ElseIf LDO2InputComboBox.SelectedIndex = 1 Then
-                    tempInString = 9
+                    inputCode = 9
                 ElseIf LDO2InputComboBox.SelectedIndex > 1 Then
-                    tempInString = tempInString + 1
+                    inputCode = inputCode + 1
                 End If
 
-                If tempInString < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempInString, 16).ToUpper
+                If inputCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(inputCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempInString, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(inputCode, 16).ToUpper
                 End If
-                If tempDelay < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempDelay, 16).ToUpper
+                If delayCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(delayCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempDelay, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(delayCode, 16).ToUpper
                 End If
-                If temp < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(temp, 16).ToUpper
+                If thresholdCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(thresholdCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(temp, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(thresholdCode, 16).ToUpper
                 End If
 
-                temp = Convert.ToByte(Math.Round((CSng(LDO3ThresholdTextBox.Text) / 4.096) * 256, 0))
+                thresholdCode = Convert.ToByte(Math.Round((CSng(LDO3ThresholdTextBox.Text) / 4.096) * 256, 0))
 
-                tempInString = LDO3InputComboBox.SelectedIndex
-                tempDelay = LDO3DelayComboBox.SelectedIndex
+                inputCode = LDO3InputComboBox.SelectedIndex
+                delayCode = LDO3DelayComboBox.SelectedIndex
                 If LDO3InputComboBox.SelectedIndex = 0 Or LDO3InputComboBox.SelectedIndex = 7 Then
-                    temp = Math.Round(temp / 2)
-                    If LDO3InputComboBox.SelectedIndex = 7 Then tempInString = 8
+                    thresholdCode = Math.Round(thresholdCode / 2)
+                    If LDO3InputComboBox.SelectedIndex = 7 Then inputCode = 8
                 ElseIf LDO3InputComboBox.SelectedIndex = 1 Then
-                    tempInString = 9
+                    inputCode = 9
                 ElseIf LDO3InputComboBox.SelectedIndex > 2 Then
-                    tempInString = tempInString + 1
+                    inputCode = inputCode + 1
                 End If
 
-                If tempInString < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempInString, 16).ToUpper
+                If inputCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(inputCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempInString, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(inputCode, 16).ToUpper
                 End If
-                If tempDelay < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempDelay, 16).ToUpper
+                If delayCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(delayCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempDelay, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(delayCode, 16).ToUpper
                 End If
-                If temp < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(temp, 16).ToUpper
+                If thresholdCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(thresholdCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(temp, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(thresholdCode, 16).ToUpper
                 End If
 
-                temp = Convert.ToByte(Math.Round((CSng(LDO4ThresholdTextBox.Text) / 4.096) * 256, 0))
+                thresholdCode = Convert.ToByte(Math.Round((CSng(LDO4ThresholdTextBox.Text) / 4.096) * 256, 0))
 
-                tempInString = LDO4InputComboBox.SelectedIndex
-                tempDelay = LDO4DelayComboBox.SelectedIndex
+                inputCode = LDO4InputComboBox.SelectedIndex
+                delayCode = LDO4DelayComboBox.SelectedIndex
                 If LDO4InputComboBox.SelectedIndex = 0 Or LDO4InputComboBox.SelectedIndex = 7 Then
-                    temp = Math.Round(temp / 2)
-                    If LDO4InputComboBox.SelectedIndex = 7 Then tempInString = 8
+                    thresholdCode = Math.Round(thresholdCode / 2)
+                    If LDO4InputComboBox.SelectedIndex = 7 Then inputCode = 8
                 ElseIf LDO4InputComboBox.SelectedIndex = 1 Then
-                    tempInString = 9
+                    inputCode = 9
                 ElseIf LDO4InputComboBox.SelectedIndex > 3 Then
-                    tempInString = tempInString + 1
+                    inputCode = inputCode + 1
                 End If
 
-                If tempInString < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempInString, 16).ToUpper
+                If inputCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(inputCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempInString, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(inputCode, 16).ToUpper
                 End If
-                If tempDelay < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempDelay, 16).ToUpper
+                If delayCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(delayCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempDelay, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(delayCode, 16).ToUpper
                 End If
-                If temp < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(temp, 16).ToUpper
+                If thresholdCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(thresholdCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(temp, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(thresholdCode, 16).ToUpper
                 End If
 
                 ' The PWRON entry has no WAKE mapping; index 1 is shifted like any other index
                 ' above 0.
-                temp = Convert.ToByte(Math.Round((CSng(PWRONThresholdTextBox.Text) / 4.096) * 256, 0))
+                thresholdCode = Convert.ToByte(Math.Round((CSng(PWRONThresholdTextBox.Text) / 4.096) * 256, 0))
 
 
-                tempInString = PWRONInputComboBox.SelectedIndex
-                tempDelay = PWRONDelayComboBox.SelectedIndex
+                inputCode = PWRONInputComboBox.SelectedIndex
+                delayCode = PWRONDelayComboBox.SelectedIndex
                 If PWRONInputComboBox.SelectedIndex = 0 Or PWRONInputComboBox.SelectedIndex = 7 Then
-                    temp = Math.Round(temp / 2)
-                    If PWRONInputComboBox.SelectedIndex = 7 Then tempInString = 8
+                    thresholdCode = Math.Round(thresholdCode / 2)
+                    If PWRONInputComboBox.SelectedIndex = 7 Then inputCode = 8
                 ElseIf PWRONInputComboBox.SelectedIndex > 0 Then
-                    tempInString = tempInString + 1
+                    inputCode = inputCode + 1
                 End If
 
-                If tempInString < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempInString, 16).ToUpper
+                If inputCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(inputCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempInString, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(inputCode, 16).ToUpper
                 End If
-                If tempDelay < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(tempDelay, 16).ToUpper
+                If delayCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(delayCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(tempDelay, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(delayCode, 16).ToUpper
                 End If
-                If temp < 16 Then
-                    MakeCommand = MakeCommand & "S0" & Convert.ToString(temp, 16).ToUpper
+                If thresholdCode < 16 Then
+                    MakeCommand = MakeCommand & "S0" & Convert.ToString(thresholdCode, 16).ToUpper
                 Else
-                    MakeCommand = MakeCommand & "S" & Convert.ToString(temp, 16).ToUpper
+                    MakeCommand = MakeCommand & "S" & Convert.ToString(thresholdCode, 16).ToUpper
                 End If
 
                 ' "pZ" closes the frame, and the whole table goes out as a single send.
@@ -658,8 +658,6 @@ Partial Friend Class Sequencingform
 
     'Checks for "#" in threshold automatically eliminates them because they have to be manually checked before writing to the chip
     Private Sub B1ThresholdTextBox_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles B1ThresholdTextBox.Leave
-        ' Only the B1 box is cleaned on leave; the other threshold boxes are cleaned when the
-        ' table is downloaded.
         B1ThresholdTextBox.Text = B1ThresholdTextBox.Text.Replace("#", "0")
     End Sub
 

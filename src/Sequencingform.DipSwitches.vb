@@ -200,13 +200,13 @@ Partial Class Sequencingform
             ButtonB1.Text = "Buck 1 is enabled"
             ' Bit 0 of CurrentlyOn belongs to Buck 1; the other regulators' bits are left as they
             ' are.
-            CurrentlyOn = CurrentlyOn Or 1
+            CurrentlyOn = CurrentlyOn Or B1On
         Else 'button is red if state is false.
             ButtonB1.BackColor = Color.Red
             ButtonB1.Text = "Buck 1 is disabled"
             ' Clears only bit 0 and keeps the other regulators' bits, e.g. &H1F And &HFE = &H1E;
             ' any bits above bit 7 are cleared too.
-            CurrentlyOn = CurrentlyOn And &HFE
+            CurrentlyOn = CurrentlyOn And B1Off
         End If
         ' Pads to two hex digits so the board always receives one full byte, e.g. 5 becomes "05"
         ' and &H1E stays "1E".
