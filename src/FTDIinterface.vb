@@ -41,7 +41,7 @@ Public Class FTDIinterface
     ''' <summary>
     ''' Set true for the duration of a send or receive and cleared on every exit path.
     ''' </summary>
-    Public FTDIbusy As Boolean  'this signals that the FPGA is doing something and we must wait
+    Public FTDIbusy As Boolean  'this signals that a send or receive is in progress and we must wait
     Public BytesWritten As UInt32
 
     'Private
@@ -108,7 +108,7 @@ Public Class FTDIinterface
 
         ' The loop ends early only once enough bytes are queued. A timeout or a failed queue query
         ' reports failure without reading anything.
-        If DateAndTime.Timer() > EndTime Or ReturnCode <> 0 Then
+        If DateAndTime.Timer() > EndTime Or ReturnCode <> FT_OK Then
             FTDIbusy = False
             FTDIreceive = "Read failed"
             Exit Function
@@ -141,7 +141,7 @@ Public Class FTDIinterface
         ReturnCode = FT_Write(DeviceHandle, strWriteBuffer, BufferSize, BytesWritten)
 
         ' A partial write, where fewer characters were written than sent, counts as a failure.
-        If ReturnCode <> 0 Or Len(strWriteBuffer) <> BytesWritten Then
+        If ReturnCode <> FT_OK Or Len(strWriteBuffer) <> BytesWritten Then
             FTDIbusy = False
             FTDIsend = "Write Failed"
             Exit Function
