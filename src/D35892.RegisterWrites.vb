@@ -605,11 +605,9 @@ Partial Class D35892
 		' the new state.
 		OVENwriteBox.Text = OVENhex
 		
-		' With auto-update off, TextChanged sends nothing, so this method sends its own command
-		' string.
+		' With auto-update off, TextChanged sends nothing, so this method sends OVEN itself.
 		If checkAutoUpdateCommand.Checked = False Then
-			DC590B.FTDIsend(String.Concat("sS68S10S", OVENhex, "pZ"))
-			TestFTDIStatus(1)
+			SendOVEN()
 		End If
 	End Sub
 	
